@@ -10,8 +10,8 @@ Partial Public Class frmClientDocument
     ''' Stays "Cancel" until a save succeeds, then becomes "Save".
     ''' </summary>
     Private lReturnValue As String
-    Private docDataAdapter As SqlDataAdapter
-    Private dsClientDocs As DataSet
+    Private docDataAdapter As New SqlDataAdapter
+    Private dsClientDocs As New DataSet
     Private lDocType As String
     Friend WithEvents recClientDocument As DevExpress.XtraRichEdit.RichEditControl
 
@@ -20,7 +20,7 @@ Partial Public Class frmClientDocument
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub frmClientDocument_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmClientDocument_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         'sets overall form return value to cancel
         lReturnValue = "Cancel"
@@ -118,6 +118,8 @@ Partial Public Class frmClientDocument
         docDataAdapter.Update(dsClientDocs, "ClientDocuments")
         'clear dataset for next action
         dsClientDocs.Clear()
+        docDataAdapter.Fill(dsClientDocs, "ClientDocuments")
+        lDocType = "Existing"
 
         'resets document modified detector to false
         Me.recClientDocument.Modified = False
@@ -181,6 +183,12 @@ Partial Class frmClientDocument
     ''' Signature for handlers that receive a CustDataEventArgs.
     ''' </summary>
     Public Delegate Sub CustDataDelegate(ByVal sender As Object, ByVal e As CustDataEventArgs)
+
+    Public Event CustDataEvent As CustDataDelegate
+
+    Private Sub frmClientDocument_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        RaiseEvent CustDataEvent(Me, New CustDataEventArgs(lReturnValue))
+    End Sub
 
 End Class
 #End Region

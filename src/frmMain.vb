@@ -110,6 +110,7 @@ Public Class frmMain
             XtraMessageBox.Show("Unable to connect to database. Use the connection tool to setup the database connection string.", "Unable to connect", MessageBoxButtons.OK)
             dbNotFound = True
             Application.Exit()
+            Return
         End If
 
         initialiseAll()

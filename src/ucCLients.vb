@@ -100,13 +100,13 @@ Public Class ucCLients
         glbSelectedClientID = -1
 
         Dim frm As New frmClientsAdd
-        AddHandler frm.CustData, AddressOf evtFromFrmClientAdd
+        AddHandler frm.CustDataEvent, AddressOf evtFromFrmClientAdd
         frm.ShowDialog()
 
     End Sub
 
     Private Sub evtFromFrmClientAdd(sender As Object, ByVal e As frmClientsAdd.CustDataEventArgs)
-        If e.MyValue = "Save" Then
+        If e.MyValue = "Yes" Then
             Dim foundRecord As Boolean = False
             gvClients.MoveFirst()
             ' Matches on the trimmed name rather than the ID, since the ID was reset to -1 before
@@ -130,7 +130,7 @@ Public Class ucCLients
         glbSelectedClientID = CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), Integer)
 
         Dim frm As New frmClientProperties
-        AddHandler frm.CustData, AddressOf evtFromFrmProperties
+        AddHandler frm.CustDataEvent, AddressOf evtFromFrmProperties
         frm.ShowDialog()
 
     End Sub
@@ -168,7 +168,7 @@ Public Class ucCLients
 
     Private Sub butSearch_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As New frmClientSearch
-        AddHandler frm.CustData, AddressOf evtFromFrmClientSearch
+        AddHandler frm.CustDataEvent, AddressOf evtFromFrmClientSearch
         frm.ShowDialog()
     End Sub
 
@@ -211,7 +211,7 @@ Public Class ucCLients
         ' the chosen client.
         gvClients.FindFilterText = ""
         Dim frm As New frmContactsAll
-        AddHandler frm.CustData, AddressOf evtFromFrmContactSearch
+        AddHandler frm.CustDataEvent, AddressOf evtFromFrmContactSearch
         frm.ShowDialog()
     End Sub
 

@@ -1,0 +1,360 @@
+' Stand-in for DevExpress XtraScheduler: SchedulerControl as a plain week list (ListView) of the
+' appointments from Start for 7 days, grouped by resource, with New, Open (also double-click) and
+' Delete; DateNavigator as a MonthCalendar whose selected day moves its SchedulerControl.
+' Test hooks (the user's actions as code): SchedulerControl.CreateAppointment (the New button),
+' SchedulerControl.ShowEditAppointmentForm(apt) (double-click / Open),
+' SchedulerControl.DeleteAppointment(apt) (Delete), SchedulerControl.VisibleAppointments (the rows
+' of the list, in order), DateNavigator.DateTime = d (picking a day in the calendar).
+Imports System.ComponentModel
+
+Namespace DevExpress.XtraScheduler
+
+    Public Enum SchedulerGroupType
+        None = 0
+        [Date] = 1
+        Resource = 2
+    End Enum
+
+    Public Enum SchedulerViewType
+        Day = 0
+        Week = 1
+        Month = 2
+        Timeline = 3
+        WorkWeek = 4
+        FullWeek = 5
+        Gantt = 6
+        Agenda = 7
+        Year = 8
+    End Enum
+
+    Public Class AppointmentEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property Appointment As Appointment
+
+        Public Sub New(apt As Appointment)
+            Appointment = apt
+        End Sub
+    End Class
+
+    Public Class AppointmentFormEventArgs
+        Inherits AppointmentEventArgs
+        Public Property OpenRecurrenceForm As Boolean
+        Public Property Handled As Boolean
+        Public Property DialogResult As DialogResult
+
+        Public Sub New(apt As Appointment, openRecurrenceForm As Boolean)
+            MyBase.New(apt)
+            Me.OpenRecurrenceForm = openRecurrenceForm
+        End Sub
+    End Class
+
+    Public Delegate Sub AppointmentEventHandler(sender As Object, e As AppointmentEventArgs)
+    Public Delegate Sub AppointmentFormEventHandler(sender As Object, e As AppointmentFormEventArgs)
+
+    Public Class TimeRuler
+    End Class
+
+    ' DayView, WorkWeekView, FullWeekView, YearView settings: stored only.
+    Public Class SchedulerViewOptions
+        Public Property TopRowTime As TimeSpan
+        Public Property Enabled As Boolean = True
+        Public Property UseOptimizedScrolling As Boolean
+        Public ReadOnly Property TimeRulers As New List(Of TimeRuler)
+    End Class
+
+    Public Class SchedulerViewRepository
+        Public ReadOnly Property DayView As New SchedulerViewOptions
+        Public ReadOnly Property WorkWeekView As New SchedulerViewOptions
+        Public ReadOnly Property FullWeekView As New SchedulerViewOptions
+        Public ReadOnly Property YearView As New SchedulerViewOptions
+    End Class
+
+    Public Class SchedulerControl
+        Inherits UserControl
+        Implements ISupportInitialize
+
+        Public Event InitNewAppointment As AppointmentEventHandler
+        Public Event EditAppointmentFormShowing As AppointmentFormEventHandler
+
+        Private WithEvents _storage As SchedulerDataStorage
+        Private _start As Date = Today
+        Private _groupType As SchedulerGroupType
+        Private ReadOnly shown As New List(Of Appointment)
+        Private ReadOnly lblRange As New Label With {.AutoSize = True, .Padding = New Padding(6)}
+        Private WithEvents lvAppointments As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
+        Private WithEvents btnBack As New Button With {.Text = "<", .Width = 30}
+        Private WithEvents btnToday As New Button With {.Text = "Today"}
+        Private WithEvents btnForward As New Button With {.Text = ">", .Width = 30}
+        Private WithEvents btnNew As New Button With {.Text = "New"}
+        Private WithEvents btnOpen As New Button With {.Text = "Open"}
+        Private WithEvents btnDelete As New Button With {.Text = "Delete"}
+
+        Public Sub New()
+            For Each c In {"Day", "Time", "Subject", "Location", "Label", "Status", "Case", "Resource"}
+                lvAppointments.Columns.Add(c, If(c = "Subject" OrElse c = "Location", 180, 90))
+            Next
+            Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 32}
+            bar.Controls.AddRange(New Control() {btnBack, btnToday, btnForward, lblRange, btnNew, btnOpen, btnDelete})
+            Controls.Add(lvAppointments)
+            Controls.Add(bar)
+        End Sub
+
+        Public ReadOnly Property Views As New SchedulerViewRepository
+        Public Property ActiveViewType As SchedulerViewType = SchedulerViewType.FullWeek
+        Public Property MenuManager As Object
+
+        Public ReadOnly Property DayView As SchedulerViewOptions
+            Get
+                Return Views.DayView
+            End Get
+        End Property
+
+        Public ReadOnly Property WorkWeekView As SchedulerViewOptions
+            Get
+                Return Views.WorkWeekView
+            End Get
+        End Property
+
+        Public ReadOnly Property FullWeekView As SchedulerViewOptions
+            Get
+                Return Views.FullWeekView
+            End Get
+        End Property
+
+        Public Property DataStorage As SchedulerDataStorage
+            Get
+                Return _storage
+            End Get
+            Set(value As SchedulerDataStorage)
+                _storage = value
+                RefreshData()
+            End Set
+        End Property
+
+        Public Property Start As Date
+            Get
+                Return _start
+            End Get
+            Set(value As Date)
+                _start = value.Date
+                RefreshData()
+            End Set
+        End Property
+
+        Public Property GroupType As SchedulerGroupType
+            Get
+                Return _groupType
+            End Get
+            Set(value As SchedulerGroupType)
+                _groupType = value
+                RefreshData()
+            End Set
+        End Property
+
+        Public Sub GoToDate(d As Date)
+            Start = d
+        End Sub
+
+        ' The appointments in the list, in the order shown.
+        Public ReadOnly Property VisibleAppointments As List(Of Appointment)
+            Get
+                Return New List(Of Appointment)(shown)
+            End Get
+        End Property
+
+        Private ReadOnly Property Selected As Appointment
+            Get
+                If lvAppointments.SelectedItems.Count = 0 Then Return Nothing
+                Return CType(lvAppointments.SelectedItems(0).Tag, Appointment)
+            End Get
+        End Property
+
+        ' A new appointment on the selected appointment's day (else today when shown, else the
+        ' first day shown) at 09:00 for 30 minutes, for the first resource.
+        Public Sub CreateAppointment(allDay As Boolean, recurring As Boolean)
+            Dim day As Date = If(Selected IsNot Nothing, Selected.Start.Date, If(Today >= _start AndAlso Today < _start.AddDays(7), Today, _start))
+            Dim apt As Appointment = _storage.CreateAppointment(AppointmentType.Normal)
+            apt.AllDay = allDay
+            apt.Start = If(allDay, day, day.AddHours(9))
+            apt.End = If(allDay, day.AddDays(1), day.AddHours(9.5))
+            If Selected IsNot Nothing Then
+                apt.ResourceId = Selected.ResourceId
+            ElseIf _storage.Resources.Items.Count > 0 Then
+                apt.ResourceId = _storage.Resources.Items(0).Id
+            End If
+            RaiseEvent InitNewAppointment(Me, New AppointmentEventArgs(apt))
+            ShowEditAppointmentForm(apt, recurring)
+        End Sub
+
+        Public Sub ShowEditAppointmentForm(apt As Appointment)
+            ShowEditAppointmentForm(apt, False)
+        End Sub
+
+        Public Sub ShowEditAppointmentForm(apt As Appointment, openRecurrenceForm As Boolean)
+            RaiseEvent EditAppointmentFormShowing(Me, New AppointmentFormEventArgs(apt, openRecurrenceForm))
+        End Sub
+
+        Public Sub DeleteAppointment(apt As Appointment)
+            _storage.Appointments.Remove(apt)
+        End Sub
+
+        Public Overrides Sub Refresh()
+            RefreshData()
+            MyBase.Refresh()
+        End Sub
+
+        Public Sub RefreshData()
+            Dim winEnd As Date = _start.AddDays(7)
+            lblRange.Text = _start.ToString("dd/MM/yyyy") & " - " & winEnd.AddDays(-1).ToString("dd/MM/yyyy")
+            shown.Clear()
+            lvAppointments.BeginUpdate()
+            lvAppointments.Items.Clear()
+            lvAppointments.Groups.Clear()
+            If _storage IsNot Nothing Then
+                Dim apts = _storage.Appointments.Items.Where(Function(a) a.Start < winEnd AndAlso (a.End > _start OrElse a.Start >= _start)).OrderBy(Function(a) a.Start).ToList()
+                Dim resources = _storage.Resources.Items
+                If _groupType = SchedulerGroupType.Resource Then
+                    ' Resource by resource, then those of no known resource.
+                    Dim ordered As New List(Of Appointment)
+                    For Each r In resources
+                        ordered.AddRange(apts.Where(Function(a) CStr(a.ResourceId) = CStr(r.Id)))
+                    Next
+                    ordered.AddRange(apts.Except(ordered))
+                    apts = ordered
+                End If
+                Dim labels = _storage.Appointments.Labels
+                Dim statuses = _storage.Appointments.Statuses
+                For Each a In apts
+                    Dim res = resources.FirstOrDefault(Function(r) CStr(r.Id) = CStr(a.ResourceId))
+                    Dim lbl = labels.GetById(a.LabelKey)
+                    Dim st = statuses.GetById(a.StatusKey)
+                    Dim item As New ListViewItem(New String() {
+                        a.Start.ToString("ddd dd/MM/yyyy"),
+                        If(a.AllDay, "All day", a.Start.ToString("HH:mm") & " - " & a.End.ToString("HH:mm")),
+                        a.Subject, a.Location,
+                        If(lbl Is Nothing, "", lbl.DisplayName), If(st Is Nothing, "", st.DisplayName),
+                        Convert.ToString(a.CustomFields("CaseNumber")),
+                        If(res Is Nothing, "", res.Caption)}) With {.Tag = a}
+                    If lbl IsNot Nothing AndAlso lbl.Color.A > 0 Then item.BackColor = lbl.Color
+                    If _groupType = SchedulerGroupType.Resource Then
+                        Dim caption As String = If(res Is Nothing, "(no resource)", res.Caption)
+                        Dim g As ListViewGroup = lvAppointments.Groups.Cast(Of ListViewGroup).FirstOrDefault(Function(x) x.Header = caption)
+                        If g Is Nothing Then g = lvAppointments.Groups.Add(caption, caption)
+                        item.Group = g
+                    End If
+                    lvAppointments.Items.Add(item)
+                    shown.Add(a)
+                Next
+            End If
+            lvAppointments.EndUpdate()
+        End Sub
+
+        Private Sub _storage_DataChanged(sender As Object, e As EventArgs) Handles _storage.DataChanged
+            RefreshData()
+        End Sub
+
+        Private Sub lvAppointments_ItemActivate(sender As Object, e As EventArgs) Handles lvAppointments.ItemActivate, btnOpen.Click
+            If Selected IsNot Nothing Then ShowEditAppointmentForm(Selected)
+        End Sub
+
+        Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
+            CreateAppointment(False, False)
+        End Sub
+
+        Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+            If Selected IsNot Nothing Then DeleteAppointment(Selected)
+        End Sub
+
+        Private Sub btnNavigate_Click(sender As Object, e As EventArgs) Handles btnBack.Click, btnToday.Click, btnForward.Click
+            Start = If(sender Is btnToday, Today, _start.AddDays(If(sender Is btnBack, -7, 7)))
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ' ---- DateNavigator ----
+
+    Public Class CalendarAppearanceOptions
+        Public Property UseFont As Boolean
+    End Class
+
+    Public Class CalendarCellAppearance
+        Public Property FontStyleDelta As FontStyle
+        Public ReadOnly Property Options As New CalendarAppearanceOptions
+    End Class
+
+    Public Class CalendarAppearance
+        Public ReadOnly Property DayCellSpecial As New CalendarCellAppearance
+    End Class
+
+    Public Class CalendarTimeProperties
+        Implements ISupportInitialize
+        Public ReadOnly Property Buttons As New List(Of DevExpress.XtraEditors.Controls.EditorButton)
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    Public Class DateNavigator
+        Inherits UserControl
+        Implements ISupportInitialize
+
+        Private WithEvents calendar As New MonthCalendar With {.Dock = DockStyle.Top, .MaxSelectionCount = 1}
+
+        Public Sub New()
+            Controls.Add(calendar)
+        End Sub
+
+        Public Property SchedulerControl As SchedulerControl
+        Public Property CellPadding As Padding
+        Public ReadOnly Property CalendarAppearance As New CalendarAppearance
+        Public ReadOnly Property CalendarTimeProperties As New CalendarTimeProperties
+
+        ' Setting the day acts as the user picking it: the scheduler goes to it.
+        Public Property DateTime As Date
+            Get
+                Return calendar.SelectionStart
+            End Get
+            Set(value As Date)
+                calendar.SetDate(value)
+                If SchedulerControl IsNot Nothing Then SchedulerControl.GoToDate(value)
+            End Set
+        End Property
+
+        Public Property EditValue As Object
+            Get
+                Return DateTime
+            End Get
+            Set(value As Object)
+                DateTime = CDate(value)
+            End Set
+        End Property
+
+        Public Property FirstDayOfWeek As DayOfWeek
+            Get
+                Return CType((CInt(calendar.FirstDayOfWeek) + 1) Mod 7, DayOfWeek)
+            End Get
+            Set(value As DayOfWeek)
+                calendar.FirstDayOfWeek = CType((CInt(value) + 6) Mod 7, Day)
+            End Set
+        End Property
+
+        Private Sub calendar_DateSelected(sender As Object, e As DateRangeEventArgs) Handles calendar.DateSelected
+            If SchedulerControl IsNot Nothing Then SchedulerControl.GoToDate(e.Start)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
