@@ -10,7 +10,7 @@ Public Module TestDb
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "manageme-" & Guid.NewGuid().ToString("N") & ".db")
         SqliteConnection.CreateFile(path)
         modMain.connectionString = "Data Source=" & path & ";Version=3;FailIfMissing=True"
-        Exec(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ManageMe.sql")))
+        Exec(IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TestDb).Assembly.Location), "ManageMe.sql")))
         Return path
     End Function
 

@@ -15,5 +15,14 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.ManageMe.frmMain
         End Sub
+
+        Protected Overrides Sub OnRun()
+            Try
+                MyBase.OnRun()
+            Catch ex As ObjectDisposedException When dbNotFound
+                ' frmMain closed itself in Load because the database could not be reached; Mono
+                ' then fails to show the disposed form, and there is nothing left to run.
+            End Try
+        End Sub
     End Class
 End Namespace

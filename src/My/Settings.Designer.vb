@@ -8,7 +8,7 @@ Partial Friend NotInheritable Class Settings
 
     Public ReadOnly Property ManageMeDBConnectionString() As String
         Get
-            Return Global.System.Configuration.ConfigurationManager.ConnectionStrings("ManageMe.Settings.ManageMeDBConnectionString").ConnectionString
+            Return Global.System.Configuration.ConfigurationManager.ConnectionStrings("ManageMe.Settings.ManageMeDBConnectionString")?.ConnectionString
         End Get
     End Property
 End Class

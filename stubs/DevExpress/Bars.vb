@@ -1,5 +1,5 @@
-' Stand-in for DevExpress.XtraBars (bar items, ribbon, status bar): the ribbon's pages, groups and item links are shown
-' as one WinForms ToolStrip; the status bar as a StatusStrip of labels.
+' Stand-in for DevExpress.XtraBars (bar items): each link of an item in the ribbon or status bar is a WinForms tool
+' strip item - a button (BarButtonItem, BarCheckItem), a check box or a "Caption value" label (BarEditItem).
 ' Test hook: BarItem.PerformClick() raises ItemClick as a click on the item's tool strip button does.
 Imports System.ComponentModel
 Imports DevExpress.Utils
@@ -9,44 +9,29 @@ Namespace DevExpress.XtraBars
     Public Enum BarItemLinkAlignment
         [Default]
         Left
-        Right
     End Enum
 
     Public Enum BarItemPaintStyle
         [Standard]
-        Caption
         CaptionGlyph
-        CaptionInMenu
     End Enum
 
     Public Enum BarButtonStyle
         [Default]
         Check
-        DropDown
-        CheckDropDown
     End Enum
 
     Public Enum CheckBoxVisibility
         None
         BeforeText
-        AfterText
-    End Enum
-
-    Public Enum BarItemVisibility
-        Always
-        Never
-        OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-        Public Sub New(item As BarItem, link As BarItemLink)
+        Public Sub New(item As BarItem)
             Me.Item = item
-            Me.Link = link
         End Sub
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
     End Class
 
     Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)
@@ -54,7 +39,6 @@ Namespace DevExpress.XtraBars
     Public Class BarItemImageOptions
         Inherits ImageCollectionOptions
         Public Property ImageToTextAlignment As XtraEditors.ImageAlignToText
-        Public Property AllowGlyphSkinning As DefaultBoolean
     End Class
 
     Public Class BarItemLink
@@ -62,14 +46,10 @@ Namespace DevExpress.XtraBars
             Me.Item = item
         End Sub
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
     End Class
 
     Public Class LinkPersistInfo
         Public Sub New(item As BarItem)
-            Me.Item = item
-        End Sub
-        Public Sub New(item As BarItem, beginGroup As Boolean)
             Me.Item = item
         End Sub
         Public ReadOnly Property Item As BarItem
@@ -86,24 +66,8 @@ Namespace DevExpress.XtraBars
             Return l
         End Function
 
-        Public Overloads Function Add(item As BarItem, beginGroup As Boolean) As BarItemLink
-            Dim l As New BarItemLink(item) With {.BeginGroup = beginGroup}
-            Add(l)
-            Return l
-        End Function
-
         Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
             MyBase.InsertItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
             If Changed IsNot Nothing Then Changed()
         End Sub
     End Class
@@ -113,7 +77,6 @@ Namespace DevExpress.XtraBars
         Inherits Component
         Private _caption As String = ""
         Private _enabled As Boolean = True
-        Private _visibility As BarItemVisibility = BarItemVisibility.Always
         Protected ReadOnly StripItems As New List(Of ToolStripItem)
         Public Event ItemClick As ItemClickEventHandler
 
@@ -122,8 +85,6 @@ Namespace DevExpress.XtraBars
 
         Public Property Id As Integer
         Public Property Name As String
-        Public Property Hint As String
-        Public Property Tag As Object
         Public Property SuperTip As SuperToolTip
         Public Property Alignment As BarItemLinkAlignment
         Public Property PaintStyle As BarItemPaintStyle
@@ -151,22 +112,12 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Public Property Visibility As BarItemVisibility
-            Get
-                Return _visibility
-            End Get
-            Set(value As BarItemVisibility)
-                _visibility = value
-                UpdateStripItems()
-            End Set
-        End Property
-
         Public Sub PerformClick()
             OnClick(Nothing)
         End Sub
 
         Protected Overridable Sub OnClick(link As BarItemLink)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         Protected Overridable Function CreateStripItem() As ToolStripItem
@@ -178,9 +129,7 @@ Namespace DevExpress.XtraBars
         Protected Overridable Sub UpdateStripItem(t As ToolStripItem)
             t.Text = Caption.Replace("&", "")
             t.Enabled = Enabled
-            t.Visible = Visibility <> BarItemVisibility.Never
-            t.Image = If(ImageOptions.LargeImage, ImageOptions.Image)
-            If Hint <> "" Then t.ToolTipText = Hint
+            t.Image = ImageOptions.Image
         End Sub
 
         Protected Sub UpdateStripItems()
@@ -205,14 +154,10 @@ Namespace DevExpress.XtraBars
     Public Class BarButtonItem
         Inherits BarItem
         Private _down As Boolean
-        Public Event DownChanged As ItemClickEventHandler
-
         Public Sub New()
         End Sub
 
         Public Property ButtonStyle As BarButtonStyle
-        Public Property AllowAllUp As Boolean
-        Public Property GroupIndex As Integer
 
         Public Property Down As Boolean
             Get
@@ -222,7 +167,6 @@ Namespace DevExpress.XtraBars
                 If value = _down Then Return
                 _down = value
                 UpdateStripItems()
-                RaiseEvent DownChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property
 
@@ -246,7 +190,6 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Property CheckBoxVisibility As CheckBoxVisibility
-        Public Property GroupIndex As Integer
 
         Public Property Checked As Boolean
             Get
@@ -256,7 +199,7 @@ Namespace DevExpress.XtraBars
                 If value = _checked Then Return
                 _checked = value
                 UpdateStripItems()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
+                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me))
             End Set
         End Property
 
@@ -281,16 +224,6 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    Public Class BarStaticItem
-        Inherits BarItem
-        Public Sub New()
-        End Sub
-
-        Protected Overrides Function CreateStripItem() As ToolStripItem
-            Return New ToolStripLabel
-        End Function
-    End Class
-
     ' An item with an editor: a check box when Edit is a RepositoryItemCheckEdit, otherwise a label "Caption value".
     Public Class BarEditItem
         Inherits BarItem
@@ -302,7 +235,6 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Property Edit As RepositoryItem
-        Public Property EditWidth As Integer
 
         Public Property EditValue As Object
             Get

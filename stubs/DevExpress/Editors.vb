@@ -8,58 +8,37 @@ Imports DevExpress.XtraEditors.Controls
 
 Namespace DevExpress.XtraEditors
     Public Enum ImageAlignToText
-        None
-        LeftCenter
+        [Default]
         TopCenter
-        RightCenter
-        BottomCenter
     End Enum
 
     Public Enum ImageLocation
         [Default]
         MiddleCenter
-        MiddleLeft
-        MiddleRight
     End Enum
 
     Public Class FormIconOptions
         Public Property Icon As Icon
-        Public Property Image As Image
-        Public Property SvgImage As Svg.SvgImage
         Public Property ShowIcon As Boolean = True
     End Class
 
     Public Class XtraForm
         Inherits Form
         Public ReadOnly Property IconOptions As New FormIconOptions
-        Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 
     Public Class XtraUserControl
         Inherits UserControl
-        Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 
     Public Class XtraMessageBox
         Public Shared Property AutoAnswer As Func(Of String, DialogResult)
         Public Shared Property LastText As String
 
-        Public Shared Function Show(text As String) As DialogResult
-            Return Show(text, "", MessageBoxButtons.OK)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return Show(text, caption, MessageBoxButtons.OK)
-        End Function
-
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return Show(text, caption, buttons, MessageBoxIcon.None)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             LastText = text
             If AutoAnswer IsNot Nothing Then Return AutoAnswer(text)
-            Return MessageBox.Show(text, caption, buttons, icon)
+            Return MessageBox.Show(text, caption, buttons)
         End Function
     End Class
 
@@ -78,11 +57,6 @@ Namespace DevExpress.XtraEditors
         Public Property DateType As FilterDateType
     End Class
 
-    Public Class StyleController
-        Inherits Component
-        Public ReadOnly Property Appearance As New AppearanceObject
-    End Class
-
     Public Class SimpleButtonImageOptions
         Inherits ImageCollectionOptions
         Public Property Location As ImageLocation
@@ -92,10 +66,8 @@ Namespace DevExpress.XtraEditors
     Public Class SimpleButton
         Inherits Button
         Public ReadOnly Property ImageOptions As New SimpleButtonImageOptions
-        Public ReadOnly Property Appearance As New AppearanceObject
         Public Property SuperTip As SuperToolTip
         Public Property StyleController As Object
-        Public Property AllowFocus As Boolean = True
     End Class
 
     Public Class LabelControl
@@ -104,8 +76,6 @@ Namespace DevExpress.XtraEditors
             AutoSize = True
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public Property SuperTip As SuperToolTip
-        Public Property StyleController As Object
     End Class
 
     Public Class GroupControl
@@ -115,13 +85,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property AppearanceCaption As New AppearanceObject
-    End Class
-
-    Public Class PanelControl
-        Inherits Panel
-        Public ReadOnly Property Appearance As New AppearanceObject
     End Class
 
     ' Base of the editors: holds the value, raises EditValueChanged; the inner WinForms control shows it.
@@ -131,7 +94,6 @@ Namespace DevExpress.XtraEditors
         Private _props As RepositoryItem
         Protected Updating As Boolean
         Public Event EditValueChanged As EventHandler
-        Public Event EditValueChanging As ChangingEventHandler
 
         Public Sub New()
             Size = New Size(100, 20)
@@ -152,9 +114,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public Property SuperTip As SuperToolTip
-        Public Property StyleController As Object
         Public Overridable Property EditValue As Object
 
         Public Property [ReadOnly] As Boolean
@@ -229,19 +188,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property SelectedText As String
-            Get
-                Return Box.SelectedText
-            End Get
-            Set(value As String)
-                Box.SelectedText = value
-            End Set
-        End Property
-
-        Public Sub SelectAll()
-            Box.SelectAll()
-        End Sub
-
         Protected Friend Overrides Sub OnPropertiesChanged()
             Box.ReadOnly = Properties.ReadOnly
             If Properties.MaxLength > 0 Then Box.MaxLength = Properties.MaxLength
@@ -279,7 +225,6 @@ Namespace DevExpress.XtraEditors
         Protected ReadOnly Combo As ComboBox
         Private _value As Object
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Public Sub New()
             Combo = New ComboBox With {.Dock = DockStyle.Fill, .DropDownStyle = ComboBoxStyle.DropDown}
@@ -313,7 +258,6 @@ Namespace DevExpress.XtraEditors
             ShowValue()
             If SelectedIndex <> oldIndex Then
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
             End If
             If changed Then
                 OnTextChanged(EventArgs.Empty)
@@ -490,12 +434,14 @@ Namespace DevExpress.XtraEditors
                 Return Picker.Value
             End Get
             Set(value As Object)
+                Updating = True
                 If value Is Nothing OrElse value Is DBNull.Value OrElse (TypeOf value Is String AndAlso value = "") Then
                     Picker.Checked = False
                 Else
                     Picker.Value = CDate(value)
                     Picker.Checked = True
                 End If
+                Updating = False
                 OnTextChanged(EventArgs.Empty)
                 RaiseEditValueChanged()
             End Set
@@ -531,35 +477,18 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum ButtonPredefines
         Combo
-        Ellipsis
-        DropDown
-        Glyph
-        Close
-        Clear
-        Search
     End Enum
 
     Public Enum EditValueChangedFiringMode
         [Default]
-        Buffered
     End Enum
 
     Public Class EditorButton
-        Public Sub New()
-        End Sub
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
         End Sub
         Public Property Kind As ButtonPredefines
     End Class
-
-    Public Class ChangingEventArgs
-        Inherits CancelEventArgs
-        Public Property OldValue As Object
-        Public Property NewValue As Object
-    End Class
-
-    Public Delegate Sub ChangingEventHandler(sender As Object, e As ChangingEventArgs)
 
     Public Class ComboBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of Object)
@@ -608,23 +537,8 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.ClearItems()
             If Changed IsNot Nothing Then Changed()
         End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As Object)
-            MyBase.SetItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
     End Class
 
-    Public Class RadioGroupItem
-        Public Sub New()
-        End Sub
-        Public Sub New(value As Object, description As String)
-            Me.Value = value
-            Me.Description = description
-        End Sub
-        Public Property Value As Object
-        Public Property Description As String
-    End Class
 End Namespace
 
 Namespace DevExpress.XtraEditors.Repository
@@ -638,9 +552,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property Name As String
         Public Property AutoHeight As Boolean = True
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
         Public ReadOnly Property DisplayFormat As New FormatInfo
 
@@ -670,7 +581,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTextEdit
         Inherits RepositoryItem
         Private _maxLength As Integer
-        Public Property Mask As Object
         Public Property MaxLength As Integer
             Get
                 Return _maxLength
@@ -723,7 +633,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
-        Public Property IsFloatValue As Boolean
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
     End Class
@@ -746,6 +655,5 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemRadioGroup
         Inherits RepositoryItem
-        Public ReadOnly Property Items As New List(Of RadioGroupItem)
     End Class
 End Namespace

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraLayout
         Inherits Component
         Implements ISupportInitialize
         Public Property Name As String
-        Public Property Text As String
         Public Property TextVisible As Boolean = True
         Public Property TextSize As Size
         Public Property Location As Point
@@ -28,11 +27,7 @@ Namespace DevExpress.XtraLayout
         Inherits BaseLayoutItem
         Public Property EnableIndentsWithoutBorders As DefaultBoolean
         Public Property GroupBordersVisible As Boolean = True
-        Public ReadOnly Property Items As New LayoutItemCollection
-    End Class
-
-    Public Class LayoutItemCollection
-        Inherits List(Of BaseLayoutItem)
+        Public ReadOnly Property Items As New List(Of BaseLayoutItem)
     End Class
 
     Public Class LayoutControl

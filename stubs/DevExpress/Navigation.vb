@@ -14,22 +14,16 @@ Namespace DevExpress.XtraBars.Navigation
     Public Enum HeaderElementType
         Image
         Text
-        HeaderControl
-        ContextButtons
         ExpandButton
         CheckBox
     End Enum
 
     Public Enum AccordionControlState
         Normal
-        Minimized
     End Enum
 
     Public Enum ScrollBarMode
         [Default]
-        Auto
-        Fluent
-        Touch
         Hidden
     End Enum
 
@@ -52,33 +46,14 @@ Namespace DevExpress.XtraBars.Navigation
         Public Property Name As String
         Public Property Text As String
         Public Property Hint As String
-        Public Property Tag As Object
         Public Property Style As ElementStyle
         Public Property SuperTip As SuperToolTip
-        Public Property Visible As Boolean = True
         Public ReadOnly Property ImageOptions As New ImageCollectionOptions
         Public ReadOnly Property HeaderTemplate As New List(Of HeaderElementInfo)
-        Public ReadOnly Property Elements As New List(Of AccordionControlElement)
 
         Public Sub PerformClick()
             If Owner IsNot Nothing AndAlso Owner.AllowItemSelection Then Owner.SelectElement(Me)
             RaiseEvent Click(Me, EventArgs.Empty)
-        End Sub
-    End Class
-
-    Public Class AccordionElementCollection
-        Inherits System.Collections.ObjectModel.Collection(Of AccordionControlElement)
-        Friend Changed As Action
-
-        Public Sub AddRange(elements As AccordionControlElement())
-            For Each el In elements
-                Add(el)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As AccordionControlElement)
-            MyBase.InsertItem(index, item)
-            Changed()
         End Sub
     End Class
 
@@ -89,10 +64,9 @@ Namespace DevExpress.XtraBars.Navigation
 
         Public Sub New()
             MinimumSize = New Size(110, 0)
-            Elements.Changed = AddressOf Rebuild
         End Sub
 
-        Public ReadOnly Property Elements As New AccordionElementCollection
+        Public ReadOnly Property Elements As New List(Of AccordionControlElement)
         Public ReadOnly Property OptionsMinimizing As New AccordionOptionsMinimizing
         Public Property AllowItemSelection As Boolean
         Public Property ExpandGroupOnHeaderClick As Boolean
@@ -112,9 +86,8 @@ Namespace DevExpress.XtraBars.Navigation
             Next
         End Sub
 
-        ' One button per element, top to bottom.
-        Private Sub Rebuild()
-            Controls.Clear()
+        ' One button per element, top to bottom, made once the designer has added the elements.
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
             For Each el In Elements
                 el.Owner = Me
                 Dim target = el
@@ -127,10 +100,6 @@ Namespace DevExpress.XtraBars.Navigation
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-            Rebuild()
         End Sub
     End Class
 End Namespace

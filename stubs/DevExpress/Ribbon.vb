@@ -8,14 +8,11 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraBars.Ribbon
     Public Enum RibbonQuickAccessToolbarLocation
         [Default]
-        Above
-        Below
         Hidden
     End Enum
 
     Public Enum RibbonPageGroupAlignment
         [Default]
-        Near
         Far
     End Enum
 
@@ -27,146 +24,20 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class RibbonPageGroup
         Inherits Component
-        Private _text As String = ""
-        Private _visible As Boolean = True
-        Friend Changed As Action
-
-        Public Sub New()
-            ItemLinks.Changed = AddressOf OnChanged
-        End Sub
-
-        Public Sub New(text As String)
-            Me.New()
-            _text = text
-        End Sub
-
         Public Property Name As String
+        Public Property Text As String
         Public Property Alignment As RibbonPageGroupAlignment
         Public Property CaptionButtonVisible As DefaultBoolean
-        Public Property AllowTextClipping As Boolean
-        Public Property ShowCaptionButton As Boolean
-        Public ReadOnly Property ImageOptions As New ImageCollectionOptions
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
-
-        Public Property Text As String
-            Get
-                Return _text
-            End Get
-            Set(value As String)
-                _text = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                OnChanged()
-            End Set
-        End Property
-
-        Protected Sub OnChanged()
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-    End Class
-
-    Public Class RibbonPageGroupCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPageGroup)
-        Friend Changed As Action
-
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each g In groups
-                Add(g)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageGroup)
-            MyBase.InsertItem(index, item)
-            item.Changed = Sub() If Changed IsNot Nothing Then Changed()
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
     End Class
 
     Public Class RibbonPage
         Inherits Component
-        Private _text As String = ""
-        Private _visible As Boolean = True
-        Friend Changed As Action
-
-        Public Sub New()
-            Groups.Changed = AddressOf OnChanged
-        End Sub
-
-        Public Sub New(text As String)
-            Me.New()
-            _text = text
-        End Sub
-
         Public Property Name As String
-        Public ReadOnly Property ImageOptions As New ImageCollectionOptions
-        Public ReadOnly Property Groups As New RibbonPageGroupCollection
-
         Public Property Text As String
-            Get
-                Return _text
-            End Get
-            Set(value As String)
-                _text = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                OnChanged()
-            End Set
-        End Property
-
-        Protected Sub OnChanged()
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-    End Class
-
-    Public Class RibbonPageCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RibbonPage)
-        Friend Changed As Action
-
-        Public Sub AddRange(pages As RibbonPage())
-            For Each p In pages
-                Add(p)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPage)
-            MyBase.InsertItem(index, item)
-            item.Changed = Sub() If Changed IsNot Nothing Then Changed()
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
-    End Class
-
-    Public Class RibbonBarItems
-        Inherits List(Of BarItem)
-    End Class
-
-    Public Class RibbonRepositoryItems
-        Inherits List(Of RepositoryItem)
+        Public Property Visible As Boolean = True
+        Public ReadOnly Property ImageOptions As New ImageCollectionOptions
+        Public ReadOnly Property Groups As New List(Of RibbonPageGroup)
     End Class
 
     Public Class RibbonToolbar
@@ -189,7 +60,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Sub AddLinks(strip As ToolStrip, links As IEnumerable(Of BarItemLink))
             For Each l In links
-                If l.BeginGroup Then strip.Items.Add(New ToolStripSeparator)
                 strip.Items.Add(l.Item.MakeStripItem(l))
             Next
         End Sub
@@ -205,13 +75,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub New()
             Dock = DockStyle.Top
             Controls.Add(_strip)
-            Pages.Changed = AddressOf Rebuild
             Height = 50
         End Sub
 
-        Public ReadOnly Property Pages As New RibbonPageCollection
-        Public ReadOnly Property Items As New RibbonBarItems
-        Public ReadOnly Property RepositoryItems As New RibbonRepositoryItems
+        Public ReadOnly Property Pages As New List(Of RibbonPage)
+        Public ReadOnly Property Items As New List(Of BarItem)
+        Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
         Public ReadOnly Property ExpandCollapseItem As New BarButtonItem
         Public ReadOnly Property SearchEditItem As New BarEditItem
         Public ReadOnly Property Toolbar As New RibbonToolbar
@@ -228,11 +97,9 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowItemCaptionsInPageHeader As Boolean
         Public Property ShowQatLocationSelector As Boolean
         Public Property ShowToolbarCustomizeItem As Boolean
-        Public Property SelectedPage As RibbonPage
 
-        ' Rebuilds the strip from the pages (skipped while the designer initialises).
+        ' Builds the strip from the pages once the designer has set them up.
         Private Sub Rebuild()
-            If _init Then Return
             _strip.SuspendLayout()
             StripBuilder.Clear(_strip)
             Dim visiblePages = Pages.Where(Function(p) p.Visible).ToList()
@@ -241,7 +108,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     If _strip.Items.Count > 0 Then _strip.Items.Add(New ToolStripSeparator)
                     _strip.Items.Add(New ToolStripLabel(p.Text) With {.Font = New Font(_strip.Font, FontStyle.Bold)})
                 End If
-                For Each g In p.Groups.Where(Function(x) x.Visible)
+                For Each g In p.Groups
                     If _strip.Items.Count > 0 Then _strip.Items.Add(New ToolStripSeparator)
                     StripBuilder.AddLinks(_strip, g.ItemLinks)
                 Next

@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress XtraScheduler: SchedulerControl as a plain week list (ListView) of the
 ' appointments from Start for 7 days, grouped by resource, with New, Open (also double-click) and
-' Delete; DateNavigator as a MonthCalendar whose selected day moves its SchedulerControl.
+' Delete; DateNavigator as a month of day buttons whose clicked day moves its SchedulerControl.
 ' Test hooks (the user's actions as code): SchedulerControl.CreateAppointment (the New button),
 ' SchedulerControl.ShowEditAppointmentForm(apt) (double-click / Open),
 ' SchedulerControl.DeleteAppointment(apt) (Delete), SchedulerControl.VisibleAppointments (the rows
@@ -75,6 +75,7 @@ Namespace DevExpress.XtraScheduler
 
         Public Event InitNewAppointment As AppointmentEventHandler
         Public Event EditAppointmentFormShowing As AppointmentFormEventHandler
+        Public Event VisibleIntervalChanged As EventHandler
 
         Private WithEvents _storage As SchedulerDataStorage
         Private _start As Date = Today
@@ -83,11 +84,11 @@ Namespace DevExpress.XtraScheduler
         Private ReadOnly lblRange As New Label With {.AutoSize = True, .Padding = New Padding(6)}
         Private WithEvents lvAppointments As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
         Private WithEvents btnBack As New Button With {.Text = "<", .Width = 30}
-        Private WithEvents btnToday As New Button With {.Text = "Today"}
+        Private WithEvents btnToday As New Button With {.Text = "Today", .Width = 60}
         Private WithEvents btnForward As New Button With {.Text = ">", .Width = 30}
-        Private WithEvents btnNew As New Button With {.Text = "New"}
-        Private WithEvents btnOpen As New Button With {.Text = "Open"}
-        Private WithEvents btnDelete As New Button With {.Text = "Delete"}
+        Private WithEvents btnNew As New Button With {.Text = "New", .Width = 60}
+        Private WithEvents btnOpen As New Button With {.Text = "Open", .Width = 60}
+        Private WithEvents btnDelete As New Button With {.Text = "Delete", .Width = 60}
 
         Public Sub New()
             For Each c In {"Day", "Time", "Subject", "Location", "Label", "Status", "Case", "Resource"}
@@ -138,6 +139,7 @@ Namespace DevExpress.XtraScheduler
             Set(value As Date)
                 _start = value.Date
                 RefreshData()
+                RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -302,29 +304,52 @@ Namespace DevExpress.XtraScheduler
         End Sub
     End Class
 
+    ' A month of day buttons (Mono's MonthCalendar draws no day numbers), Monday first by default.
     Public Class DateNavigator
         Inherits UserControl
         Implements ISupportInitialize
 
-        Private WithEvents calendar As New MonthCalendar With {.Dock = DockStyle.Top, .MaxSelectionCount = 1}
+        Private WithEvents _scheduler As SchedulerControl
+        Private ReadOnly days As New Panel With {.Dock = DockStyle.Top, .Height = 7 * 22}
+        Private ReadOnly title As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
+        Private _selected As Date = Today
+        Private _month As Date = New Date(Today.Year, Today.Month, 1)
+        Private _firstDay As DayOfWeek = DayOfWeek.Sunday
 
         Public Sub New()
-            Controls.Add(calendar)
+            Dim head As New Panel With {.Dock = DockStyle.Top, .Height = 26}
+            Dim prev As New Button With {.Text = "<", .Width = 30, .Dock = DockStyle.Left}
+            Dim nxt As New Button With {.Text = ">", .Width = 30, .Dock = DockStyle.Right}
+            AddHandler prev.Click, Sub() ShowMonth(_month.AddMonths(-1))
+            AddHandler nxt.Click, Sub() ShowMonth(_month.AddMonths(1))
+            head.Controls.AddRange(New Control() {title, prev, nxt})
+            Controls.Add(days)
+            Controls.Add(head)
+            ShowMonth(_month)
         End Sub
 
-        Public Property SchedulerControl As SchedulerControl
         Public Property CellPadding As Padding
         Public ReadOnly Property CalendarAppearance As New CalendarAppearance
         Public ReadOnly Property CalendarTimeProperties As New CalendarTimeProperties
 
-        ' Setting the day acts as the user picking it: the scheduler goes to it.
+        Public Property SchedulerControl As SchedulerControl
+            Get
+                Return _scheduler
+            End Get
+            Set(value As SchedulerControl)
+                _scheduler = value
+                ShowDay(value.Start)
+            End Set
+        End Property
+
+        ' Setting the day acts as the user clicking it: the scheduler goes to it.
         Public Property DateTime As Date
             Get
-                Return calendar.SelectionStart
+                Return _selected
             End Get
             Set(value As Date)
-                calendar.SetDate(value)
-                If SchedulerControl IsNot Nothing Then SchedulerControl.GoToDate(value)
+                ShowDay(value)
+                If _scheduler IsNot Nothing Then _scheduler.GoToDate(value)
             End Set
         End Property
 
@@ -339,15 +364,40 @@ Namespace DevExpress.XtraScheduler
 
         Public Property FirstDayOfWeek As DayOfWeek
             Get
-                Return CType((CInt(calendar.FirstDayOfWeek) + 1) Mod 7, DayOfWeek)
+                Return _firstDay
             End Get
             Set(value As DayOfWeek)
-                calendar.FirstDayOfWeek = CType((CInt(value) + 6) Mod 7, Day)
+                _firstDay = value
+                ShowMonth(_month)
             End Set
         End Property
 
-        Private Sub calendar_DateSelected(sender As Object, e As DateRangeEventArgs) Handles calendar.DateSelected
-            If SchedulerControl IsNot Nothing Then SchedulerControl.GoToDate(e.Start)
+        ' The calendar follows the scheduler's first day shown.
+        Private Sub _scheduler_VisibleIntervalChanged(sender As Object, e As EventArgs) Handles _scheduler.VisibleIntervalChanged
+            ShowDay(_scheduler.Start)
+        End Sub
+
+        Private Sub ShowDay(d As Date)
+            _selected = d.Date
+            ShowMonth(New Date(d.Year, d.Month, 1))
+        End Sub
+
+        Private Sub ShowMonth(month As Date)
+            _month = month
+            title.Text = month.ToString("MMMM yyyy")
+            days.Controls.Clear()
+            Dim first As Date = month.AddDays(-((month.DayOfWeek - _firstDay + 7) Mod 7))
+            For i = 0 To 6
+                days.Controls.Add(New Label With {.Text = first.AddDays(i).ToString("ddd").Substring(0, 2), .Bounds = New Rectangle(i * 30, 0, 30, 22), .TextAlign = ContentAlignment.MiddleCenter})
+            Next
+            For i = 0 To 41
+                Dim d As Date = first.AddDays(i)
+                Dim b As New Button With {.Text = d.Day.ToString, .Bounds = New Rectangle((i Mod 7) * 30, 22 + (i \ 7) * 22, 30, 22), .FlatStyle = FlatStyle.Flat, .Tag = d,
+                    .ForeColor = If(d.Month = month.Month, Color.Black, Color.Gray), .BackColor = If(d = _selected, Color.LightSteelBlue, Color.White)}
+                b.FlatAppearance.BorderSize = If(d = Today, 1, 0)
+                AddHandler b.Click, Sub() DateTime = d
+                days.Controls.Add(b)
+            Next
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

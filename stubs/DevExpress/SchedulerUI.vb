@@ -29,8 +29,8 @@ Namespace DevExpress.XtraScheduler.UI
             Set(value As SchedulerControl)
                 _control = value
                 For Each item In BarItems
-                    ' An item without a caption of its own shows its name: "Switch To Day View".
-                    If item.Caption = "" Then item.Caption = Text.RegularExpressions.Regex.Replace(item.GetType().Name.Replace("Item", ""), "\B([A-Z])", " $1")
+                    ' An item without a caption of its own shows its name: SwitchToDayViewItem "Day View".
+                    If item.Caption = "" Then item.Caption = Text.RegularExpressions.Regex.Replace(Text.RegularExpressions.Regex.Replace(item.GetType().Name, "^(SwitchTo|NavigateView|View)|Item$", ""), "\B([A-Z])", " $1")
                     If TypeOf item Is SchedulerCommandBarItem Then CType(item, SchedulerCommandBarItem).Control = value
                 Next
             End Set

@@ -24,7 +24,6 @@ Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel
         Public Property SkinName As String = "DevExpress Style"
-        Public Property UseDefaultLookAndFeel As Boolean = True
 
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName

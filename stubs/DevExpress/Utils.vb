@@ -15,39 +15,16 @@ Namespace DevExpress.Utils
         Far
     End Enum
 
-    Public Enum VertAlignment
-        [Default]
-        Top
-        Center
-        Bottom
-    End Enum
-
-    Public Enum WordWrap
-        [Default]
-        Wrap
-        NoWrap
-    End Enum
-
     Public Class AppearanceOptions
-        Public Property UseBackColor As Boolean
-        Public Property UseForeColor As Boolean
         Public Property UseFont As Boolean
-        Public Property UseTextOptions As Boolean
-        Public Property UseBorderColor As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment
-        Public Property VAlignment As VertAlignment
-        Public Property WordWrap As WordWrap
     End Class
 
     Public Class AppearanceObject
         Public Property BackColor As Color
-        Public Property BackColor2 As Color
-        Public Property ForeColor As Color
-        Public Property BorderColor As Color
         Public Property Font As Font
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
@@ -56,10 +33,7 @@ Namespace DevExpress.Utils
     Public Class ImageCollectionOptions
         Public Property Image As Image
         Public Property SvgImage As Svg.SvgImage
-        Public Property Icon As Icon
         Public Property SvgImageSize As Size
-        Public Property ImageIndex As Integer = -1
-        Public Property LargeImage As Image
     End Class
 
     Public MustInherit Class BaseToolTipItem
@@ -75,10 +49,6 @@ Namespace DevExpress.Utils
         Inherits BaseToolTipItem
         Public Property LeftIndent As Integer
         Public ReadOnly Property ImageOptions As New ImageCollectionOptions
-    End Class
-
-    Public Class ToolTipSeparatorItem
-        Inherits BaseToolTipItem
     End Class
 
     Public Class SuperToolTip
