@@ -132,6 +132,7 @@ Public Class frmTaskProperties
         End If
 
         glbCaseText = strTempDescription
+        glbAppointmentFromTask = True
         ucScheduler.Instance.SchedulerControl1.CreateAppointment(False, False)
 
     End Sub

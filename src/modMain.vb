@@ -95,11 +95,6 @@ Public Module modMain
         dsSettings.Clear()
         settingsDataAdapter.SelectCommand = New SqlCommand("SELECT * FROM Settings", New SqlConnection(connectionString))
         settingsDataAdapter.Fill(dsSettings, "Settings")
-        For Each row As DataRow In dsSettings.Tables(0).Rows
-            If row("settingName").ToString = "showOverdueNotification" Then
-                glbShowOverdue = row("settingValueString").ToString.Trim.ToLower = "true"
-            End If
-        Next
     End Sub
 
     ''' <summary>

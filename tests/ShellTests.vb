@@ -96,6 +96,7 @@ Public Class ShellTests
         TestDb.Fresh()
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0), ('b', 'Open', @p0, @p0), ('c', 'On Hold', @p0, @p0), ('d', 'Closed', @p0, @p0), ('e', 'Open', @p1, @p1)", Today.AddDays(-2), Today)
         Dim before As Integer = AlertControl.ShownCount
+        modMain.glbShowOverdue = True ' as the dashboard sets it from showOverdueNotification (J6)
 
         Dim main As frmMain = StartMain()
 
@@ -108,7 +109,7 @@ Public Class ShellTests
     <Fact>
     Public Sub J5_No_alert_when_showOverdueNotification_is_off()
         TestDb.Fresh()
-        TestDb.Exec("UPDATE Settings SET settingValueString = 'false' WHERE settingName = 'showOverdueNotification'")
+        modMain.glbShowOverdue = False
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0)", Today.AddDays(-2))
         Dim before As Integer = AlertControl.ShownCount
 

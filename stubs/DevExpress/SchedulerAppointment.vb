@@ -70,12 +70,6 @@ Namespace DevExpress.XtraScheduler
             Storage.Remove(Me)
         End Sub
 
-        Public ReadOnly Property Id As Object
-            Get
-                Return GetValue("AppointmentId")
-            End Get
-        End Property
-
         Public Property Subject As String
             Get
                 Return Convert.ToString(GetValue("Subject"))
@@ -142,30 +136,12 @@ Namespace DevExpress.XtraScheduler
             End Set
         End Property
 
-        Public Property LabelId As Integer
-            Get
-                Return CInt(If(LabelKey, 0))
-            End Get
-            Set(value As Integer)
-                LabelKey = value
-            End Set
-        End Property
-
         Public Property StatusKey As Object
             Get
                 Return GetValue("Status")
             End Get
             Set(value As Object)
                 SetValue("Status", value)
-            End Set
-        End Property
-
-        Public Property StatusId As Integer
-            Get
-                Return CInt(If(StatusKey, 0))
-            End Get
-            Set(value As Integer)
-                StatusKey = value
             End Set
         End Property
 

@@ -19,12 +19,8 @@ Namespace DevExpress.XtraScheduler
         Day = 0
         Week = 1
         Month = 2
-        Timeline = 3
         WorkWeek = 4
         FullWeek = 5
-        Gantt = 6
-        Agenda = 7
-        Year = 8
     End Enum
 
     Public Class AppointmentEventArgs
@@ -92,7 +88,7 @@ Namespace DevExpress.XtraScheduler
 
         Public Sub New()
             For Each c In {"Day", "Time", "Subject", "Location", "Label", "Status", "Case", "Resource"}
-                lvAppointments.Columns.Add(c, If(c = "Subject" OrElse c = "Location", 180, 90))
+                lvAppointments.Columns.Add(c, If(c = "Subject" OrElse c = "Location", 180, If(c = "Day", 110, 90)))
             Next
             Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 32}
             bar.Controls.AddRange(New Control() {btnBack, btnToday, btnForward, lblRange, btnNew, btnOpen, btnDelete})

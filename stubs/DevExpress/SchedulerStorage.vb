@@ -80,12 +80,11 @@ Namespace DevExpress.XtraScheduler
         Public Id As String
         Public DisplayName As String
         Public MenuCaption As String
-        Public Color As String
     End Class
 
     ' Column names by mapping; fields, so the mapping name can be looked up by name.
     Public Class AppointmentMappingInfo
-        Public AppointmentId, Start, [End], Subject, Location, Description, AllDay, Label, Status,
+        Public Start, [End], Subject, Location, Description, AllDay, Label, Status,
             ResourceId, Type, RecurrenceInfo, ReminderInfo, TimeZoneId As String
     End Class
 
@@ -162,12 +161,6 @@ Namespace DevExpress.XtraScheduler
             End Get
         End Property
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Items.Count
-            End Get
-        End Property
-
         Public Function IsNewAppointment(apt As Appointment) As Boolean
             Return apt.Row Is Nothing
         End Function
@@ -201,8 +194,6 @@ Namespace DevExpress.XtraScheduler
         Inherits IEnumerable(Of T)
         Sub Clear()
         Function Add(item As T) As Integer
-        ReadOnly Property Count As Integer
-        Default ReadOnly Property Item(index As Integer) As T
     End Interface
 
     Public Class StorageCollection(Of T)
@@ -217,18 +208,6 @@ Namespace DevExpress.XtraScheduler
             list.Add(item)
             Return list.Count - 1
         End Function
-
-        Public ReadOnly Property Count As Integer Implements IStorageCollection(Of T).Count
-            Get
-                Return list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As T Implements IStorageCollection(Of T).Item
-            Get
-                Return list(index)
-            End Get
-        End Property
 
         Public Function GetEnumerator() As IEnumerator(Of T) Implements IEnumerable(Of T).GetEnumerator
             Return list.GetEnumerator()
