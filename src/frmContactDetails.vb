@@ -97,7 +97,7 @@ Public Class frmContactDetails
         Dim subCommandsBuilder As New SqlClient.SqlCommandBuilder(contactsDataAdapter)
         contactsDataAdapter.Update(dsContacts, "Contacts")
 
-        dsCases.Clear()
+        dsContacts.Clear()
         contactsDataAdapter.Fill(dsContacts, "Contacts")
 
         ' This raises CustDataEvent so the caller refreshes its list. It must run before Close.

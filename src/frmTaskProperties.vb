@@ -160,11 +160,12 @@ Public Class frmTaskProperties
         commandBuilder = New SqlCommandBuilder(taskDataAdapter)
         taskDataAdapter.Update(dsToDo, "Tasks")
 
-        dsCases.Clear()
+        dsToDo.Clear()
 
         'Refresh the dataset
-        taskDataAdapter.Fill(dsCases, "Tasks")
+        taskDataAdapter.Fill(dsToDo, "Tasks")
 
+        ReturnValue = "Save"
         Me.Close()
 
     End Sub
@@ -176,6 +177,7 @@ Public Class frmTaskProperties
         glbNoteNew = True
         ReturnValue = "Save"
         frmTaskNotesAdd.ShowDialog()
+        If gvTasknotes.RowCount > 0 Then butViewNotes.Visible = True
 
     End Sub
 

@@ -118,10 +118,11 @@ Public Class ucCases
             casesDataAdapter.Fill(dsCasesFull, "CasesFull")
             Dim positionFound As Boolean = False
             ' The walk follows the grid's sorted and filtered order, so a saved case hidden by the
-            ' status filter is not found and focus falls back to the first row.
+            ' status filter is not found and focus falls back to the first row; with no row left
+            ' there is nothing to walk.
             gvCases.MoveFirst()
             If CStr(gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseNumber")) = glbSelectedCase Then positionFound = True
-            While positionFound = False
+            While positionFound = False And gvCases.RowCount > 0
                 gvCases.MoveNext()
                 If CStr(gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseNumber")) = glbSelectedCase Then positionFound = True
                 ' IsLastRow is tested after the row has been compared, so the last row is still
@@ -141,6 +142,7 @@ Public Class ucCases
     Private Sub butNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles butNotes.ItemClick
         glbSelectedCase = gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseNumber")
         glbSelectedCaseDescription = gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseDescription")
+        glbNoteNew = True
         frmNoteAdd.ShowDialog()
     End Sub
     Private Sub gvCases_CustomUnboundColumnData(sender As Object, e As CustomColumnDataEventArgs) Handles gvCases.CustomUnboundColumnData

@@ -190,13 +190,13 @@ Public Class ucToDo
                 bFourFound = True
             End If
 
-            Do Until bFourFound = True
+            Do Until bFourFound = True Or gvTasks.RowCount = 0
                 gvTasks.MoveNext()
                 If gvTasks.GetRowCellValue(gvTasks.FocusedRowHandle, "taskID") = glbTaskID Then
                     bFourFound = True
                 End If
-                ' If the last row is reached without a match, focus goes back to the first row, so
-                ' the loop always ends.
+                ' If the last row is reached without a match, focus goes back to the first row; with
+                ' no rows shown (the saved task filtered out) the loop does not start.
                 If bFourFound = False And gvTasks.IsLastRow = True Then
                     gvTasks.MoveFirst()
                     Exit Do

@@ -29,6 +29,8 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CurrentCellChanged, Sub() If Not syncing AndAlso Grid.CurrentRow IsNot Nothing Then view?.MoveTo(Grid.CurrentRow.Index)
             AddHandler Grid.DoubleClick, Sub() UserDoubleClick()
             AddHandler Grid.CellMouseDown, Sub(s, e) If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Grid.CurrentCell = Grid(e.ColumnIndex, e.RowIndex)
+            ' Painting asks again for unbound values (as the real grid does), so they follow the data they hang on.
+            AddHandler Grid.Paint, Sub() If view IsNot Nothing AndAlso Not pending AndAlso view.UnboundChanged(Grid) Then view.Changed()
             AddHandler FindBox.TextChanged, Sub() If view IsNot Nothing Then view.FindFilterText = FindBox.Text
         End Sub
 

@@ -140,7 +140,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private find As String = ""
         Private rows As List(Of Integer) ' list-source indices of the shown rows; Nothing until rebuilt
         Private src As DataView
-        Private ReadOnly unbound As New Dictionary(Of GridColumn, Object())
         Private focused As Integer = InvalidRow
         Private focusedRow As DataRow
 
@@ -264,27 +263,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Function ListValue(i As Integer, fieldName As String) As Object
             If src.Table.Columns.Contains(fieldName) Then Return src(i)(fieldName)
             Dim c = Columns(fieldName)
-            If c IsNot Nothing AndAlso unbound.ContainsKey(c) Then Return unbound(c)(i)
-            Return Nothing
+            If c Is Nothing OrElse Not c.IsUnbound Then Return Nothing
+            ' Asked for each time it is needed, as the grid asks while it paints, so a value that
+            ' hangs on other data follows that data.
+            Dim e As New CustomColumnDataEventArgs(c, i)
+            RaiseEvent CustomUnboundColumnData(Me, e)
+            Return e.Value
         End Function
 
-        ''' <summary>The shown rows, rebuilt when needed: unbound values, filter, find panel, sort, then focus.</summary>
+        ''' <summary>The shown rows, rebuilt when needed: filter, find panel, sort, then focus.</summary>
         Private Function Shown() As List(Of Integer)
             If rows IsNot Nothing Then Return rows
             Dim r As New List(Of Integer)
             rows = r
             src = GridControl?.List
-            unbound.Clear()
             If src IsNot Nothing Then
-                For Each c In Columns.Where(Function(x) x.IsUnbound)
-                    Dim values(src.Count - 1) As Object
-                    unbound(c) = values
-                    For i = 0 To src.Count - 1
-                        Dim e As New CustomColumnDataEventArgs(c, i)
-                        RaiseEvent CustomUnboundColumnData(Me, e)
-                        values(i) = e.Value
-                    Next
-                Next
                 Dim terms = FindTerms()
                 For i = 0 To src.Count - 1
                     Dim row = i
@@ -294,9 +287,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Dim prev = focused
             Dim keep = r.FindIndex(Function(x) src(x).Row Is focusedRow)
+            Dim lost = keep < 0 AndAlso focusedRow IsNot Nothing ' the focused row is gone (e.g. the table was refilled)
             focused = If(r.Count = 0, InvalidRow, If(keep >= 0, keep, Math.Min(Math.Max(prev, 0), r.Count - 1)))
             focusedRow = If(r.Count = 0, Nothing, src(r(focused)).Row)
-            If focused <> prev Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, focused))
+            If focused <> prev OrElse lost Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, focused))
             Return r
         End Function
 
@@ -358,6 +352,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return src IsNot Nothing AndAlso src.Table.Columns.Contains(c.FieldName) AndAlso src.Table.Columns(c.FieldName).DataType Is GetType(Boolean)
         End Function
 
+        Private Function CellValue(i As Integer, c As GridColumn) As Object
+            Return If(IsCheck(c), ListValue(i, c.FieldName), c.DisplayFormat.GetDisplayText(ListValue(i, c.FieldName)))
+        End Function
+
+        ''' <summary>True when an unbound cell shown in the grid no longer holds what the view gives for it now.</summary>
+        Friend Function UnboundChanged(g As DataGridView) As Boolean
+            Dim r = Shown(), cols = VisibleColumns()
+            If g.Rows.Count <> r.Count OrElse g.Columns.Count <> cols.Count Then Return False
+            For h = 0 To r.Count - 1
+                For k = 0 To cols.Count - 1
+                    If cols(k).IsUnbound AndAlso Not Equals(g.Rows(h).Cells(k).Value, CellValue(r(h), cols(k))) Then Return True
+                Next
+            Next
+            Return False
+        End Function
+
         ''' <summary>Fills the grid with the shown rows, raising RowStyle per row and applying its back colour.</summary>
         Friend Sub Render(g As DataGridView)
             Dim r = Shown(), cols = VisibleColumns()
@@ -373,7 +383,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim shownRows As New List(Of DataGridViewRow)
             For h = 0 To r.Count - 1
                 Dim i = r(h), row As New DataGridViewRow
-                row.CreateCells(g, cols.Select(Function(c) If(IsCheck(c), ListValue(i, c.FieldName), c.DisplayFormat.GetDisplayText(ListValue(i, c.FieldName)))).ToArray())
+                row.CreateCells(g, cols.Select(Function(c) CellValue(i, c)).ToArray())
                 shownRows.Add(row)
                 Dim e As New RowStyleEventArgs(h)
                 RaiseEvent RowStyle(Me, e)

@@ -5,10 +5,6 @@ Namespace DevExpress.XtraScheduler
 
     Public Enum AppointmentType
         Normal = 0
-        Pattern = 1
-        Occurrence = 2
-        ChangedOccurrence = 3
-        DeletedOccurrence = 4
     End Enum
 
     Public Class Appointment

@@ -1,8 +1,9 @@
 ' Stand-in for DevExpress XtraScheduler: SchedulerControl as a plain week list (ListView) of the
-' appointments from Start for 7 days, grouped by resource, with New, Open (also double-click) and
-' Delete; DateNavigator as a month of day buttons whose clicked day moves its SchedulerControl.
+' appointments from Start for 7 days, grouped by resource, with New, open on double-click and
+' Delete (the ribbon's items move the week); DateNavigator as a month of day buttons whose clicked
+' day moves its SchedulerControl.
 ' Test hooks (the user's actions as code): SchedulerControl.CreateAppointment (the New button),
-' SchedulerControl.ShowEditAppointmentForm(apt) (double-click / Open),
+' SchedulerControl.ShowEditAppointmentForm(apt) (double-click),
 ' SchedulerControl.DeleteAppointment(apt) (Delete), SchedulerControl.VisibleAppointments (the rows
 ' of the list, in order), DateNavigator.DateTime = d (picking a day in the calendar).
 Imports System.ComponentModel
@@ -11,15 +12,10 @@ Namespace DevExpress.XtraScheduler
 
     Public Enum SchedulerGroupType
         None = 0
-        [Date] = 1
         Resource = 2
     End Enum
 
     Public Enum SchedulerViewType
-        Day = 0
-        Week = 1
-        Month = 2
-        WorkWeek = 4
         FullWeek = 5
     End Enum
 
@@ -71,7 +67,7 @@ Namespace DevExpress.XtraScheduler
 
         Public Event InitNewAppointment As AppointmentEventHandler
         Public Event EditAppointmentFormShowing As AppointmentFormEventHandler
-        Public Event VisibleIntervalChanged As EventHandler
+        Friend Event VisibleIntervalChanged As EventHandler
 
         Private WithEvents _storage As SchedulerDataStorage
         Private _start As Date = Today
@@ -79,11 +75,7 @@ Namespace DevExpress.XtraScheduler
         Private ReadOnly shown As New List(Of Appointment)
         Private ReadOnly lblRange As New Label With {.AutoSize = True, .Padding = New Padding(6)}
         Private WithEvents lvAppointments As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
-        Private WithEvents btnBack As New Button With {.Text = "<", .Width = 30}
-        Private WithEvents btnToday As New Button With {.Text = "Today", .Width = 60}
-        Private WithEvents btnForward As New Button With {.Text = ">", .Width = 30}
         Private WithEvents btnNew As New Button With {.Text = "New", .Width = 60}
-        Private WithEvents btnOpen As New Button With {.Text = "Open", .Width = 60}
         Private WithEvents btnDelete As New Button With {.Text = "Delete", .Width = 60}
 
         Public Sub New()
@@ -91,7 +83,7 @@ Namespace DevExpress.XtraScheduler
                 lvAppointments.Columns.Add(c, If(c = "Subject" OrElse c = "Location", 180, If(c = "Day", 110, 90)))
             Next
             Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 32}
-            bar.Controls.AddRange(New Control() {btnBack, btnToday, btnForward, lblRange, btnNew, btnOpen, btnDelete})
+            bar.Controls.AddRange(New Control() {lblRange, btnNew, btnDelete})
             Controls.Add(lvAppointments)
             Controls.Add(bar)
         End Sub
@@ -201,7 +193,7 @@ Namespace DevExpress.XtraScheduler
             MyBase.Refresh()
         End Sub
 
-        Public Sub RefreshData()
+        Private Sub RefreshData()
             Dim winEnd As Date = _start.AddDays(7)
             lblRange.Text = _start.ToString("dd/MM/yyyy") & " - " & winEnd.AddDays(-1).ToString("dd/MM/yyyy")
             shown.Clear()
@@ -251,7 +243,7 @@ Namespace DevExpress.XtraScheduler
             RefreshData()
         End Sub
 
-        Private Sub lvAppointments_ItemActivate(sender As Object, e As EventArgs) Handles lvAppointments.ItemActivate, btnOpen.Click
+        Private Sub lvAppointments_ItemActivate(sender As Object, e As EventArgs) Handles lvAppointments.ItemActivate
             If Selected IsNot Nothing Then ShowEditAppointmentForm(Selected)
         End Sub
 
@@ -261,10 +253,6 @@ Namespace DevExpress.XtraScheduler
 
         Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
             If Selected IsNot Nothing Then DeleteAppointment(Selected)
-        End Sub
-
-        Private Sub btnNavigate_Click(sender As Object, e As EventArgs) Handles btnBack.Click, btnToday.Click, btnForward.Click
-            Start = If(sender Is btnToday, Today, _start.AddDays(If(sender Is btnBack, -7, 7)))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

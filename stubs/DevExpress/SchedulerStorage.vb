@@ -10,11 +10,6 @@ Namespace DevExpress.XtraScheduler
 
     Public Class PersistentObjectsEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Objects As IList
-
-        Public Sub New(objects As IList)
-            Me.Objects = objects
-        End Sub
     End Class
 
     Public Class SchedulerDataStorage
@@ -48,8 +43,8 @@ Namespace DevExpress.XtraScheduler
             Return apt
         End Function
 
-        Friend Sub Raise(kind As String, apt As Appointment)
-            Dim e As New PersistentObjectsEventArgs(New List(Of Appointment) From {apt})
+        Friend Sub Raise(kind As String)
+            Dim e As New PersistentObjectsEventArgs
             Select Case kind
                 Case "Inserted" : RaiseEvent AppointmentsInserted(Me, e)
                 Case "Changed" : RaiseEvent AppointmentsChanged(Me, e)
@@ -144,7 +139,7 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         ' One Appointment per live row of the bound table, the same object each time.
-        Public ReadOnly Property Items As List(Of Appointment)
+        Friend ReadOnly Property Items As List(Of Appointment)
             Get
                 Dim list As New List(Of Appointment)
                 If Table Is Nothing Then Return list
@@ -172,7 +167,7 @@ Namespace DevExpress.XtraScheduler
             Table.Rows.Add(r)
             apt.Row = r
             known(r) = apt
-            owner.Raise("Inserted", apt)
+            owner.Raise("Inserted")
             Return Table.Rows.IndexOf(r)
         End Function
 
@@ -180,11 +175,11 @@ Namespace DevExpress.XtraScheduler
             known.Remove(apt.Row)
             apt.Row.Delete()
             apt.Row = Nothing
-            owner.Raise("Deleted", apt)
+            owner.Raise("Deleted")
         End Sub
 
         Friend Sub OnChanged(apt As Appointment)
-            owner.Raise("Changed", apt)
+            owner.Raise("Changed")
         End Sub
     End Class
 
@@ -243,7 +238,6 @@ Namespace DevExpress.XtraScheduler
     Public Interface IAppointmentLabelStorage
         Inherits IStorageCollection(Of IAppointmentLabel)
         Function CreateNewLabel(id As Object, displayName As String) As IAppointmentLabel
-        Function GetById(id As Object) As IAppointmentLabel
     End Interface
 
     Public Class AppointmentLabelStorage
@@ -261,7 +255,7 @@ Namespace DevExpress.XtraScheduler
             Return l
         End Function
 
-        Public Function GetById(id As Object) As IAppointmentLabel Implements IAppointmentLabelStorage.GetById
+        Friend Function GetById(id As Object) As IAppointmentLabel
             Return list.FirstOrDefault(Function(l) CStr(l.Id) = CStr(id))
         End Function
     End Class
@@ -287,7 +281,6 @@ Namespace DevExpress.XtraScheduler
     Public Interface IAppointmentStatusStorage
         Inherits IStorageCollection(Of IAppointmentStatus)
         Function CreateNewStatus(id As Object, displayName As String) As AppointmentStatus
-        Function GetById(id As Object) As IAppointmentStatus
     End Interface
 
     Public Class AppointmentStatusStorage
@@ -298,7 +291,7 @@ Namespace DevExpress.XtraScheduler
             Return New AppointmentStatus With {.Id = id, .DisplayName = displayName, .MenuCaption = displayName}
         End Function
 
-        Public Function GetById(id As Object) As IAppointmentStatus Implements IAppointmentStatusStorage.GetById
+        Friend Function GetById(id As Object) As IAppointmentStatus
             Return list.FirstOrDefault(Function(s) CStr(s.Id) = CStr(id))
         End Function
     End Class
