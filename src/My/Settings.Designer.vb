@@ -2,7 +2,6 @@
 ''' The program's settings: the database connection string from app.config.
 ''' </summary>
 Partial Friend NotInheritable Class Settings
-    Inherits Global.System.Configuration.ApplicationSettingsBase
 
     Public Shared ReadOnly Property [Default] As Settings = New Settings()
 
