@@ -46,7 +46,8 @@ Public Class OutlookAppointmentForm
         mmoDescription.Text = apt.Description
 
         ' Scheduling a case or a task: the caller has set the globals and the flag just before
-        ' CreateAppointment. The flag is cleared so the next new appointment starts blank.
+        ' CreateAppointment. The flag and the priority are cleared, so the next new
+        ' appointment starts blank, and a task's (whose callers set no priority) keeps the new label.
         If isNew AndAlso glbAppointmentFromTask Then
             glbAppointmentFromTask = False
             txtSubject.Text = glbCaseText
@@ -54,6 +55,7 @@ Public Class OutlookAppointmentForm
             txtCaseNumber.Text = glbCaseNumber
             Dim priority As Integer = storage.Appointments.Labels.ToList().FindIndex(Function(l) l.DisplayName = glbTaskPriority)
             If priority >= 0 Then cbeLabel.SelectedIndex = priority
+            glbTaskPriority = ""
         End If
 
         Text = If(isNew, "New Appointment", apt.Subject & " - Appointment")

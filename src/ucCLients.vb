@@ -107,6 +107,7 @@ Public Class ucCLients
 
     Private Sub evtFromFrmClientAdd(sender As Object, ByVal e As frmClientsAdd.CustDataEventArgs)
         If e.MyValue = "Yes" Then
+            gvClients.FindFilterText = ""
             Dim foundRecord As Boolean = False
             gvClients.MoveFirst()
             ' Matches on the trimmed name rather than the ID, since the ID was reset to -1 before
@@ -143,6 +144,7 @@ Public Class ucCLients
             ' below walks the rows to refocus the edited client by ID.
             clientsDataAdapter.Fill(dsClients, "Clients")
 
+            gvClients.FindFilterText = ""
             Dim foundClient As Boolean = False
             gvClients.MoveFirst()
             If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), Integer) = glbSelectedClientID Then foundClient = True

@@ -61,11 +61,12 @@ Public Class ClientsTests
     <Theory>
     <InlineData("Australia", "Tasmainia", True, False)>
     <InlineData("Other", "Tonga", False, True)>
-    Public Sub J11_Add_client_shows_states_or_other_list_saves_and_focuses_the_new_client(location As String, where As String, states As Boolean, others As Boolean)
+    Public Sub J11_Add_client_shows_states_or_other_list_saves_and_focuses_the_new_client_the_find_text_hid(location As String, where As String, states As Boolean, others As Boolean)
         TestDb.Fresh()
         AddClient("Acme")
         AddClient("Zulu")
         Dim clients As ucCLients = OpenClients()
+        clients.gvClients.FindFilterText = "zulu"
         Dim shown As Boolean() = Nothing
         OnShown(Of frmClientsAdd)(Sub(f)
                                       f.txtClient.Text = "Kiwi Co"
@@ -79,6 +80,7 @@ Public Class ClientsTests
 
         Assert.Equal({states, others}, shown)
         Assert.Equal(location & "|" & where, TestDb.Scalar("SELECT clientLocation1 || '|' || clientLocation2 FROM Clients WHERE clientName = 'Kiwi Co'"))
+        Assert.Equal("", clients.gvClients.FindFilterText)
         Assert.Equal(3, clients.gvClients.RowCount)
         Assert.Equal("Kiwi Co", Focused(clients.gvClients, "clientName"))
         Assert.Equal("Manage Me - Clients - Kiwi Co", Title())
@@ -105,13 +107,14 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J12_Client_properties_by_double_click_saves_and_refocuses_the_client()
+    Public Sub J12_Client_properties_by_double_click_saves_and_refocuses_the_client_the_find_text_hid()
         TestDb.Fresh()
         AddClient("Acme", "Australia", "Victoria")
         AddClient("Beta")
         Dim clients As ucCLients = OpenClients()
+        clients.gvClients.FindFilterText = "acme"
         OnShown(Of frmClientProperties)(Sub(f)
-                                            f.txtClient.Text = "Acme Group"
+                                            f.txtClient.Text = "Delta Group"
                                             f.cbeLocation.SelectedItem = "Other"
                                             f.cbeOther.SelectedItem = "Fiji"
                                             f.butSave.PerformClick()
@@ -119,9 +122,10 @@ Public Class ClientsTests
 
         clients.gvClients.PerformDoubleClick()
 
-        Assert.Equal("Acme Group|Other|Fiji", TestDb.Scalar("SELECT clientName || '|' || clientLocation1 || '|' || clientLocation2 FROM Clients WHERE clientID = 1"))
+        Assert.Equal("Delta Group|Other|Fiji", TestDb.Scalar("SELECT clientName || '|' || clientLocation1 || '|' || clientLocation2 FROM Clients WHERE clientID = 1"))
+        Assert.Equal("", clients.gvClients.FindFilterText)
         Assert.Equal(1, Focused(clients.gvClients, "clientID"))
-        Assert.Equal("Manage Me - Clients - Acme Group", Title())
+        Assert.Equal("Manage Me - Clients - Delta Group", Title())
     End Sub
 
     <Theory>

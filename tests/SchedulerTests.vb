@@ -189,15 +189,19 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J36_Scheduling_a_task_from_the_list_fills_the_appointment_from_the_task()
+    Public Sub J36_Scheduling_a_task_after_a_case_fills_the_appointment_from_the_task_with_a_new_appointments_label()
         TestDb.Fresh()
         AddCaseAndTask()
-        Start(Function(m) m.aceToDo)
+        Dim main As frmMain = Start(Function(m) m.aceCases)
+        PressOK()
+        ucCases.Instance.butSchedueAdd.PerformClick()
+        main.aceToDo.PerformClick()
+        Application.DoEvents()
         PressOK()
 
         ucToDo.Instance.butCalendar.PerformClick()
 
-        Assert.Equal("Replace toner|Acme|C100", TestDb.Scalar("SELECT Subject || '|' || Location || '|' || CustomField1 FROM Appointments"))
+        Assert.Equal("Replace toner|Acme|C100|3", TestDb.Scalar("SELECT Subject || '|' || Location || '|' || CustomField1 || '|' || Label FROM Appointments WHERE Subject = 'Replace toner'"))
     End Sub
 
     <Theory>
