@@ -111,7 +111,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J20_Add_case_with_a_new_client_and_contact_made_on_the_spot()
+    Public Sub J20_Add_case_with_a_new_client_and_contact_made_on_the_spot_and_the_next_starts_blank()
         TestDb.Fresh()
         Seed()
         Dim cases As ucCases = OpenCases()
@@ -142,6 +142,20 @@ Public Class CasesTests
         Assert.Equal("3|4|New site|2|0", TestDb.Scalar("SELECT caseClientID || '|' || caseClientContact || '|' || caseDescription || '|' || casePriority || '|' || caseStatus FROM Cases WHERE caseNumber = '2001'"))
         Assert.Equal("2001", cases.gvCases.GetRowCellValue(0, "caseNumber"))
         Assert.Equal("Kiwi Co", cases.gvCases.GetRowCellValue(0, "clientName"))
+
+        Dim again As String = Nothing
+        XtraMessageBox.AutoAnswer = Function(text)
+                                        again &= text
+                                        Return DialogResult.OK
+                                    End Function
+        OnShown(Of frmCaseAdd)(Sub(f)
+                                   again = f.cbeClient.Text & f.cbeContact.Text & "|"
+                                   f.txtCaseNumber.Text = "2002"
+                                   f.txtDescription.Text = "Next site"
+                                   f.butSave.PerformClick()
+                               End Sub)
+        cases.butAdd.PerformClick()
+        Assert.Equal("|A client is required.", again)
     End Sub
 
     <Fact>

@@ -97,6 +97,7 @@ Public Class ShellTests
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0), ('b', 'Open', @p0, @p0), ('c', 'On Hold', @p0, @p0), ('d', 'Closed', @p0, @p0), ('e', 'Open', @p1, @p1)", Today.AddDays(-2), Today)
         Dim before As Integer = AlertControl.ShownCount
         modMain.glbShowOverdue = True ' as the dashboard sets it from showOverdueNotification (J6)
+        ucToDo.Instance.acOverdue.AutoFormDelay = 300
 
         Dim main As frmMain = StartMain()
 
@@ -104,6 +105,18 @@ Public Class ShellTests
         Assert.Contains("2", AlertControl.LastText)
         main.aceToDo.PerformClick()
         Assert.Equal(before + 2, AlertControl.ShownCount)
+
+        ' The alerts go when their time is up, even while a dialog is open.
+        Dim alertsUp As Integer = -1
+        OnShown(Of frmAbout)(Sub(f)
+                                 Dim until As Date = Now.AddSeconds(1)
+                                 While Now < until
+                                     Application.DoEvents()
+                                 End While
+                                 alertsUp = Application.OpenForms.Cast(Of Form)().Count(Function(x) x.Text = "Overdue Tasks")
+                             End Sub)
+        ucToDo.Instance.butAbout.PerformClick()
+        Assert.Equal(0, alertsUp)
     End Sub
 
     <Fact>

@@ -23,7 +23,7 @@ Public Class TasksTests
     <Theory>
     <InlineData("false", 2)>
     <InlineData("true", 3)>
-    Public Sub J32_Task_list_shows_newest_first_and_Closed_as_showClosedTasks_says(showClosed As String, shown As Integer)
+    Public Sub J32_Task_list_shows_newest_first_and_Closed_as_showClosedTasks_says_in_columns_that_fit(showClosed As String, shown As Integer)
         TestDb.Fresh()
         TestDb.Exec("UPDATE Settings SET settingValueString = @p0 WHERE settingName = 'showClosedTasks'", showClosed)
         AddTask("first", "Open", Today.AddDays(3))
@@ -35,10 +35,13 @@ Public Class TasksTests
         Assert.Equal(shown, todo.gvTasks.RowCount)
         Assert.Equal("third", todo.gvTasks.GetRowCellValue(0, "taskDescription"))
         Assert.Equal(shown, todo.beiRows.EditValue)
+        Dim grid As DataGridView = todo.gcTasks.Grid
+        Assert.NotEmpty(grid.Columns)
+        Assert.InRange(grid.Columns.Cast(Of DataGridViewColumn)().Sum(Function(c) c.Width), 1, grid.ClientSize.Width)
     End Sub
 
     <Fact>
-    Public Sub J33_Add_task_writes_the_row_and_the_list_shows_it()
+    Public Sub J33_Add_task_writes_the_row_and_the_list_shows_it_and_the_next_starts_without_a_due_date()
         TestDb.Fresh()
         Dim todo As ucToDo = OpenTasks()
         OnShown(Of frmTaskAdd)(Sub(f)
@@ -58,6 +61,15 @@ Public Class TasksTests
         Assert.Equal(Today, CDate(TestDb.Scalar("SELECT taskDateAdded FROM Tasks")))
         Assert.Equal(1, todo.gvTasks.RowCount)
         Assert.Equal("Ring back", todo.gvTasks.GetRowCellValue(0, "taskDescription"))
+
+        Dim due As Object() = Nothing
+        OnShown(Of frmTaskAdd)(Sub(f)
+                                   due = {f.deDateDue.EditValue, Nothing}
+                                   CType(f.deDateDue.Controls(0), DateTimePicker).Checked = True ' the user ticks the date box
+                                   due(1) = f.deDateDue.EditValue
+                               End Sub)
+        todo.butAdd.PerformClick()
+        Assert.Equal({Nothing, CObj(Today)}, due)
     End Sub
 
     <Theory>

@@ -320,11 +320,8 @@ Namespace DevExpress.XtraEditors
                 Return i
             End Get
             Set(value As Integer)
-                If value = -1 Then
-                    SetValue(Nothing)
-                ElseIf value >= 0 AndAlso value < Properties.Items.Count Then
-                    SetValue(Properties.Items(value))
-                End If
+                ' An index outside the items (below 0 or past the last one) empties the box.
+                SetValue(If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing))
             End Set
         End Property
 
@@ -400,7 +397,7 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ' EditValue is a Date, or Nothing when the box is unchecked (empty).
+    ' EditValue is a Date, or Nothing when the box is unchecked (empty); a date then picked starts from today.
     Public Class DateEdit
         Inherits BaseEdit
         Protected ReadOnly Picker As DateTimePicker
@@ -436,6 +433,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Object)
                 Updating = True
                 If value Is Nothing OrElse value Is DBNull.Value OrElse (TypeOf value Is String AndAlso value = "") Then
+                    Picker.Value = Date.Today
                     Picker.Checked = False
                 Else
                     Picker.Value = CDate(value)

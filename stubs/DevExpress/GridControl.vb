@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraGrid.GridControl: a find box (the always-visible find panel) above a
-' read-only, full-row-select DataGridView that its MainView GridView fills.
+' read-only, full-row-select DataGridView that its MainView GridView fills, and a bar that scrolls it sideways.
 ' Test hooks: GridControl.FindBox (the find panel's text box) and GridControl.Grid (the shown rows).
 Imports System.ComponentModel
 Imports DevExpress.XtraGrid.Views.Base
@@ -11,7 +11,7 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         Public ReadOnly Property Grid As New DataGridView With {
-            .Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
+            .ScrollBars = ScrollBars.Vertical, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
             .AllowUserToResizeRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
             .MultiSelect = False, .RowHeadersVisible = False}
         Public ReadOnly Property FindBox As New TextBox With {.Dock = DockStyle.Top, .Visible = False}
@@ -22,10 +22,16 @@ Namespace DevExpress.XtraGrid
         Private source As Object
         Private dataList As DataView
         Private pending, syncing As Boolean
+        Private ReadOnly pane As New Panel With {.Dock = DockStyle.Fill}
+        Private ReadOnly across As New HScrollBar With {.Dock = DockStyle.Bottom, .Visible = False}
 
         Public Sub New()
-            Controls.Add(Grid)
+            pane.Controls.Add(Grid)
+            Controls.Add(pane)
+            Controls.Add(across)
             Controls.Add(FindBox)
+            AddHandler pane.Resize, Sub() Arrange()
+            AddHandler across.ValueChanged, Sub() Arrange()
             AddHandler Grid.CurrentCellChanged, Sub() If Not syncing AndAlso Grid.CurrentRow IsNot Nothing Then view?.MoveTo(Grid.CurrentRow.Index)
             AddHandler Grid.DoubleClick, Sub() UserDoubleClick()
             AddHandler Grid.CellMouseDown, Sub(s, e) If e.Button = MouseButtons.Right AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then Grid.CurrentCell = Grid(e.ColumnIndex, e.RowIndex)
@@ -97,6 +103,21 @@ Namespace DevExpress.XtraGrid
             FindBox.Visible = view.OptionsFind.AlwaysVisible
             view.Render(Grid)
             syncing = False
+            Arrange()
+        End Sub
+
+        ' Mono's grid scrolls sideways by whole columns and so never passes a wide first column; where the
+        ' columns keep their widths (ColumnAutoWidth off) the grid is made wider and the bar slides it by pixels.
+        Private Sub Arrange()
+            Dim over = If(view Is Nothing OrElse view.OptionsView.ColumnAutoWidth, 0,
+                          Grid.Columns.Cast(Of DataGridViewColumn)().Sum(Function(c) c.Width) + SystemInformation.VerticalScrollBarWidth + 2 - pane.Width)
+            across.Visible = over > 0
+            If over > 0 Then
+                across.Maximum = over + pane.Width - 1 ' Mono keeps LargeChange within Maximum + 1, so Maximum goes first
+                across.LargeChange = pane.Width
+            End If
+            If across.Value > Math.Max(over, 0) Then across.Value = Math.Max(over, 0) ' raises ValueChanged, which arranges again
+            Grid.SetBounds(-across.Value, 0, pane.Width + across.Value, pane.Height)
         End Sub
 
         Friend Sub ShowFocus(handle As Integer)

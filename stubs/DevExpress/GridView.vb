@@ -377,6 +377,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim gc As DataGridViewColumn = If(IsCheck(c), New DataGridViewCheckBoxColumn(), New DataGridViewTextBoxColumn())
                 gc.HeaderText = c.Title
                 gc.Width = c.Width
+                If OptionsView.ColumnAutoWidth Then ' the columns share the grid's width, in proportion to their widths
+                    gc.FillWeight = Math.Max(1, c.Width)
+                    gc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                End If
                 gc.SortMode = DataGridViewColumnSortMode.NotSortable
                 g.Columns.Add(gc)
             Next

@@ -43,9 +43,11 @@ Namespace DevExpress.XtraBars.Alerter
             Dim area = Screen.PrimaryScreen.WorkingArea
             f.Location = New Point(area.Right - f.Width - 8, area.Bottom - f.Height - 8)
             Dim t As New Timer With {.Interval = AutoFormDelay}
+            ' Dispose as well: under Mono, Close is ignored while a modal dialog is open.
             AddHandler t.Tick, Sub(s, e)
                                    t.Dispose()
                                    f.Close()
+                                   f.Dispose()
                                End Sub
             f.Show()
             t.Start()
@@ -85,7 +87,7 @@ Namespace DevExpress.XtraSplashScreen
             End If
             _form.ShowInTaskbar = False
             _form.Show()
-            _form.Refresh()
+            Application.DoEvents() ' paints the text now: the start keeps the UI thread busy while it loads
             ShownCount += 1
             WaitForm = _form
         End Sub
