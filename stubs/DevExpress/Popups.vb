@@ -43,10 +43,9 @@ Namespace DevExpress.XtraBars.Alerter
             Dim area = Screen.PrimaryScreen.WorkingArea
             f.Location = New Point(area.Right - f.Width - 8, area.Bottom - f.Height - 8)
             Dim t As New Timer With {.Interval = AutoFormDelay}
-            ' Dispose as well: under Mono, Close is ignored while a modal dialog is open.
+            ' Dispose rather than Close: under Mono, Close is ignored while a modal dialog is open.
             AddHandler t.Tick, Sub(s, e)
                                    t.Dispose()
-                                   f.Close()
                                    f.Dispose()
                                End Sub
             f.Show()
