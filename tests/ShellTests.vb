@@ -96,6 +96,7 @@ Public Class ShellTests
         TestDb.Fresh()
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0), ('b', 'Open', @p0, @p0), ('c', 'On Hold', @p0, @p0), ('d', 'Closed', @p0, @p0), ('e', 'Open', @p1, @p1)", Today.AddDays(-2), Today)
         Dim before As Integer = AlertControl.ShownCount
+        Dim earlierAlerts As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text = "Overdue Tasks").ToList()
         modMain.glbShowOverdue = True ' as the dashboard sets it from showOverdueNotification (J6)
         ucToDo.Instance.acOverdue.AutoFormDelay = 300
 
@@ -113,7 +114,7 @@ Public Class ShellTests
                                  While Now < until
                                      Application.DoEvents()
                                  End While
-                                 alertsUp = Application.OpenForms.Cast(Of Form)().Count(Function(x) x.Text = "Overdue Tasks")
+                                 alertsUp = Application.OpenForms.Cast(Of Form)().Count(Function(x) x.Text = "Overdue Tasks" AndAlso Not earlierAlerts.Contains(x))
                              End Sub)
         ucToDo.Instance.butAbout.PerformClick()
         Assert.Equal(0, alertsUp)
