@@ -10,26 +10,27 @@ Imports DevExpress.XtraGrid.Views.Base
 
 
 ''' <summary>
-''' Strikes out rows whose taskStatus is edited to "Closed". Rows are tracked by row handle, not
-''' by their data.
+''' Strikes out rows whose taskStatus is edited to "Closed". Rows are tracked by their data row, so
+''' the strikeout stays with the task when rows are sorted, filtered or deleted.
 ''' </summary>
 Public Class GridFontHelper
 	Private view As GridView
-	Private strikeOutRows As New List(Of Integer)()
+	Private strikeOutRows As New List(Of DataRow)()
+	Private strikedFonts As New Dictionary(Of Font, Font)()
 
 	Public Sub New(v As GridView)
 		view = v
 		AddHandler view.RowCellStyle, AddressOf view_RowCellStyle
-		AddHandler view.CellValueChanging, AddressOf view_CellValueChanging
+		AddHandler view.CellValueChanged, AddressOf view_CellValueChanged
 	End Sub
 
-	Private Sub view_CellValueChanging(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
+	Private Sub view_CellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
 		If e.Column.FieldName = "taskStatus" Then
 			Dim val As String = Convert.ToString(e.Value)
 			If val = "Closed" Then
-				strikeOutRows.Add(e.RowHandle)
+				strikeOutRows.Add(view.GetDataRow(e.RowHandle))
 			Else
-				strikeOutRows.Remove(e.RowHandle)
+				strikeOutRows.Remove(view.GetDataRow(e.RowHandle))
 			End If
 			' Redrawing the row makes RowCellStyle run again, so the strikeout appears or
 			' goes.
@@ -38,14 +39,14 @@ Public Class GridFontHelper
 	End Sub
 
 	Private Sub view_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs)
-		For Each rowHandle As Integer In strikeOutRows
-			If e.RowHandle = rowHandle Then
+		For Each row As DataRow In strikeOutRows
+			If view.GetDataRow(e.RowHandle) Is row Then
 				' Family and size come from the column font; the style becomes Strikeout
-				' alone.
-				Dim strikedFont As New Font(e.Column.AppearanceCell.Font, FontStyle.Strikeout)
-				e.Appearance.Font = strikedFont
+				' alone. One struck font is made per column font and reused on every paint.
+				If Not strikedFonts.ContainsKey(e.Column.AppearanceCell.Font) Then strikedFonts.Add(e.Column.AppearanceCell.Font, New Font(e.Column.AppearanceCell.Font, FontStyle.Strikeout))
+				e.Appearance.Font = strikedFonts(e.Column.AppearanceCell.Font)
 
 			End If
-		Next rowHandle
+		Next row
 	End Sub
 End Class

@@ -65,7 +65,7 @@ Public Class frmCaseNumberSearch
         If caseFound = False Then
             XtraMessageBox.Show("Case not found.", "Case Search", MessageBoxButtons.OK)
         Else
-            Me.GetCaseNumber = txtCaseNumber.Text
+            Me.GetCaseNumber = txtCaseNumber.Text.Trim
             Me.Close()
         End If
 

@@ -226,14 +226,14 @@ Public Class frmCaseProperties
     End Sub
 
     ''' <summary>
-    ''' Names shown in the combos are mapped back to ids. If two rows share a name, the last match
-    ''' wins.
+    ''' Names shown in the combos are mapped back to ids, the contact among the case client's
+    ''' contacts. If two rows share a name, the last match wins.
     ''' </summary>
     Private Sub butSave_Click(sender As Object, e As EventArgs) Handles butSave.Click
         For Each drCases As DataRow In dsCases.Tables(0).Rows
             If drCases("caseNumber").ToString = glbSelectedCase.Trim Then
                 For Each drContacts As DataRow In dsContacts.Tables(0).Rows
-                    If drContacts("contactName").ToString = cbeContact.SelectedItem.ToString Then
+                    If CInt(drContacts("contactClientID").ToString) = glbSelectedClientID And drContacts("contactName").ToString = cbeContact.SelectedItem.ToString Then
                         drCases("caseClientContact") = CInt(drContacts("contactID").ToString)
                         ' The case email is stored only when the selected contact name is found.
                         drCases("caseEmail") = txtCaseEmail.Text
@@ -469,7 +469,7 @@ Public Class frmCaseProperties
 
     Private Sub butUserAdd_Click(sender As Object, e As EventArgs) Handles butUserAdd.Click
         ' The current contact name is kept so it can be reselected after the list is rebuilt.
-        lSelectedContactName = cbeContact.SelectedItem.ToString
+        lSelectedContactName = cbeContact.Text
         Dim lContactAdd As New frmContactAdd
         AddHandler lContactAdd.CustDataEvent, AddressOf evtFromFrmContactAdd
         lContactAdd.ShowDialog()

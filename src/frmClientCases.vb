@@ -52,6 +52,7 @@ Public Class frmClientCases
         ' how to handle information sent back from the frmCaseProperties's CustDataEvent event...
         AddHandler newPopupWindow.CustDataEvent, AddressOf Me.evtFromFrmProperties
         newPopupWindow.ShowDialog()
+        newPopupWindow.Dispose()
 
     End Sub
 

@@ -103,7 +103,7 @@ Public Class frmClientNoteAdd
 
             usingClientNote("clientNotesID") = 0
             usingClientNote("clientID") = glbSelectedClientID
-            usingClientNote("clientDateTime") = txtDateTime.Text
+            usingClientNote("clientDateTime") = Date.ParseExact(txtDateTime.Text, "dd/MM/yyyy HH:mm", Nothing)
             usingClientNote("clientNoteDescription") = txtDescription.Text.Trim
             usingClientNote("clientDocDetails") = memNotes.Text
             dsClientNotes.Tables(0).Rows.Add(usingClientNote)

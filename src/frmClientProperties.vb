@@ -133,13 +133,14 @@ Public Class frmClientProperties
                 dsRow.Item("clientName") = txtClient.Text
 
                 dsRow.Item("clientLocation1") = cbeLocation.SelectedItem.ToString
+                dsRow.Item("clientLocation2") = ""
 
                 If cbeLocation.SelectedItem.ToString = "Australia" Then
-                    dsRow.Item("clientLocation2") = cbeState.SelectedItem.ToString
+                    dsRow.Item("clientLocation2") = cbeState.Text
                 End If
 
                 If cbeLocation.SelectedItem.ToString = "Other" Then
-                    dsRow.Item("clientLocation2") = cbeOther.SelectedItem.ToString
+                    dsRow.Item("clientLocation2") = cbeOther.Text
                 End If
 
                 dsRow.Item("clientAMS") = cbAMS.Checked

@@ -131,7 +131,7 @@ Public Class frmClientsAdd
             dsClients.Clear()
             ' Reloading picks up the ID the database assigned, since the new row was sent with 0.
             clientsDataAdapter.Fill(dsClients, "Clients")
-            glbSelectedClient = txtClient.Text
+            glbSelectedClient = txtClient.Text.Trim
 
             For Each dirClients In dsClients.Tables(0).Rows
                 ' This match is case-sensitive, unlike the duplicate check above.

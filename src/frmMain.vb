@@ -107,6 +107,7 @@ Public Class frmMain
         SplashScreenManager1.ShowWaitForm()
 
         If Not isConnection() Then
+            SplashScreenManager1.CloseWaitForm()
             XtraMessageBox.Show("Unable to connect to database. Use the connection tool to setup the database connection string.", "Unable to connect", MessageBoxButtons.OK)
             dbNotFound = True
             Application.Exit()

@@ -107,7 +107,7 @@ Public Class frmNoteAdd
             Dim row As DataRow = dsNotes.Tables(0).NewRow()
             row("notesID") = 0
             row("notesCaseID") = glbSelectedCase
-            row("notesDateTime") = txtDateTime.Text
+            row("notesDateTime") = Date.ParseExact(txtDateTime.Text, "dd/MM/yyyy HH:mm", Nothing)
             row("notesDescription") = txtDescription.Text.Trim
             row("notesDetails") = memNotes.Text
             dsNotes.Tables(0).Rows.Add(row)

@@ -148,7 +148,7 @@ Public Class frmNotesActivity
     Private Sub butCopyCaseNumber_Click(sender As Object, e As EventArgs) Handles butCopyCaseNumber.Click
         ' The clipboard is cleared first, so an empty case number leaves it empty.
         Call My.Computer.Clipboard.Clear()
-        glbCopiedCase = gvAllNotes.GetRowCellValue(gvAllNotes.FocusedRowHandle, "NoteCaseNumber")
+        glbCopiedCase = gvAllNotes.GetRowCellValue(gvAllNotes.FocusedRowHandle, "NoteCaseNumber").ToString
 
         If glbCopiedCase.Length > 0 Then
             Call My.Computer.Clipboard.SetText(glbCopiedCase)

@@ -33,6 +33,7 @@ Public Class frmScheduleSearchLookup
         Dim fSearchCase As New frmCaseSearch
         AddHandler fSearchCase.CustDataEvent, AddressOf evtFromFrmCaseAdd
         fSearchCase.ShowDialog()
+        fSearchCase.Dispose()
     End Sub
 
     Private Sub evtFromFrmCaseAdd(sender As Object, e As frmCaseSearch.CustDataEventArgs)

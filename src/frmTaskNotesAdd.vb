@@ -73,7 +73,7 @@ Public Class frmTaskNotesAdd
             nRow = dsTaskNotes.Tables(0).NewRow
             nRow("tasknotesID") = 0
             nRow("tasknotesTaskID") = glbSelectedTaskID
-            nRow("tasknotesDateTime") = txtDateTime.Text
+            nRow("tasknotesDateTime") = Date.ParseExact(txtDateTime.Text, "dd/MM/yyyy HH:mm", Nothing)
             nRow("tasknotesDescription") = txtDescription.Text.Trim
             nRow("tasknotesDetails") = memNotes.Text
             dsTaskNotes.Tables(0).Rows.Add(nRow)

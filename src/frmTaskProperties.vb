@@ -141,6 +141,11 @@ Public Class frmTaskProperties
 
         'Write the changes to the database
 
+        If Convert.ToString(deDateDue.EditValue) = "" Then
+            DevExpress.XtraEditors.XtraMessageBox.Show("A due date is required.", "Blank Field", MessageBoxButtons.OK)
+            Exit Sub
+        End If
+
         For Each row As DataRow In dsToDo.Tables(0).Rows
             If CInt(row("taskID").ToString) = glbTaskID Then
 
@@ -176,8 +181,10 @@ Public Class frmTaskProperties
         glbSelectedTaskID = glbTaskID
         glbNoteNew = True
         ReturnValue = "Save"
-        frmTaskNotesAdd.ShowDialog()
-        If gvTasknotes.RowCount > 0 Then butViewNotes.Visible = True
+        Dim frmAddTaskNote As New frmTaskNotesAdd
+        AddHandler frmAddTaskNote.CustDataEvent, AddressOf evtFromFrmTaskNotesAdd
+        frmAddTaskNote.ShowDialog()
+        frmAddTaskNote.Dispose()
 
     End Sub
 
@@ -189,7 +196,7 @@ Public Class frmTaskProperties
 
     Private Sub gvTasknotes_DoubleClick(sender As Object, e As EventArgs) Handles gvTasknotes.DoubleClick
 
-        subLoadNote()
+        If gvTasknotes.RowCount > 0 Then subLoadNote()
 
     End Sub
 
@@ -208,6 +215,7 @@ Public Class frmTaskProperties
         ' After a save, this handler shows the View button if notes now exist.
         AddHandler frmAddTaskNote.CustDataEvent, AddressOf evtFromFrmTaskNotesAdd
         frmAddTaskNote.ShowDialog()
+        frmAddTaskNote.Dispose()
 
     End Sub
 

@@ -113,7 +113,7 @@ Public Class ucCLients
             ' Matches on the trimmed name rather than the ID, since the ID was reset to -1 before
             ' the form opened.
             If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientName"), String) = glbSelectedClient.Trim Then foundRecord = True
-            While foundRecord = False
+            While foundRecord = False And gvClients.RowCount > 0 And Not gvClients.IsLastRow
                 gvClients.MoveNext()
                 If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientName"), String) = glbSelectedClient.Trim Then foundRecord = True
             End While
@@ -148,7 +148,7 @@ Public Class ucCLients
             Dim foundClient As Boolean = False
             gvClients.MoveFirst()
             If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), Integer) = glbSelectedClientID Then foundClient = True
-            While foundClient = False
+            While foundClient = False And gvClients.RowCount > 0 And Not gvClients.IsLastRow
                 gvClients.MoveNext()
                 If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), Integer) = glbSelectedClientID Then foundClient = True
 
@@ -180,7 +180,7 @@ Public Class ucCLients
         gvClients.MoveFirst()
         ' The ID is compared as a string because the search form returns it as text.
         If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), String) = e.MyValue Then foundClient = True
-        While foundClient = False
+        While foundClient = False And gvClients.RowCount > 0 And Not gvClients.IsLastRow
             gvClients.MoveNext()
             If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), String) = e.MyValue Then foundClient = True
         End While
@@ -223,7 +223,7 @@ Public Class ucCLients
             Dim foundClient As Boolean = False
             gvClients.MoveFirst()
             If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), String) = e.MyValue Then foundClient = True
-            While foundClient = False
+            While foundClient = False And gvClients.RowCount > 0 And Not gvClients.IsLastRow
                 gvClients.MoveNext()
                 If CType(gvClients.GetRowCellValue(gvClients.FocusedRowHandle, "clientID"), String) = e.MyValue Then foundClient = True
             End While

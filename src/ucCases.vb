@@ -108,6 +108,7 @@ Public Class ucCases
         Dim frmPropertiesForm As New frmCaseProperties 'Instance of the form you will open and read the data from.
         AddHandler frmPropertiesForm.CustDataEvent, AddressOf evtFromFrmProperties
         frmPropertiesForm.ShowDialog()
+        frmPropertiesForm.Dispose()
     End Sub
 
     Private Sub evtFromFrmProperties(ByVal sender As Object, ByVal e As frmCaseProperties.CustDataEventArgs)

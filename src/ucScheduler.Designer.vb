@@ -584,7 +584,7 @@ Partial Class ucScheduler
         Me.SchedulerStorage1.Statuses.DataSource = Me.StatusColourBindingSource
         Me.SchedulerStorage1.Statuses.Mappings.DisplayName = "stLabelDescription"
         Me.SchedulerStorage1.Statuses.Mappings.Id = "stLabelID"
-        Me.SchedulerStorage1.Statuses.Mappings.MenuCaption = "stLabelColour"
+        Me.SchedulerStorage1.Statuses.Mappings.MenuCaption = "stLabelDescription"
         '
         'AppointmentsBindingSource
         '

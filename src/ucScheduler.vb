@@ -217,6 +217,7 @@ Public Class ucScheduler
         Dim oSearchLookup As New frmScheduleSearchLookup
         AddHandler oSearchLookup.CustDataEvent, AddressOf evtFromFrmSearchLookup
         oSearchLookup.ShowDialog()
+        oSearchLookup.Dispose()
     End Sub
 
     Private Sub evtFromFrmSearchLookup(sender As Object, e As frmScheduleSearchLookup.CustDataEventArgs)

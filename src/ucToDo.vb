@@ -167,6 +167,7 @@ Public Class ucToDo
         AddHandler frm.CustDataEvent, AddressOf evtFromFrmProperties
 
         Call frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 

@@ -216,6 +216,7 @@ Public Class CasesTests
         TestDb.Fresh()
         Seed()
         TestDb.Exec("INSERT INTO Cases VALUES ('1003', 2, 3, 'Backup failed', '', '', 2, 3)")
+        TestDb.Exec("INSERT INTO Contacts (contactClientID, contactName) VALUES (2, 'Bob')")
         Dim cases As ucCases = OpenCases("1001")
 
         InProperties(cases, Sub(p)
@@ -257,8 +258,14 @@ Public Class CasesTests
                                    n.memNotes.Text = "Reset the card."
                                    n.butSave.PerformClick()
                                End Sub)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture, us As New Globalization.CultureInfo("en-US")
+        Threading.Thread.CurrentThread.CurrentCulture = us ' a month-first machine, whose tables take its culture
+        modMain.dsNotes.Locale = us
         cases.butNotes.PerformClick()
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+        modMain.dsNotes.Locale = culture
         Assert.Equal("1001|Rang Jane|Reset the card.", TestDb.Scalar("SELECT notesCaseID || '|' || notesDescription || '|' || notesDetails FROM Notes"))
+        Assert.Equal(Today, CDate(TestDb.Scalar("SELECT notesDateTime FROM Notes")).Date)
 
         Dim viewed As Object() = Nothing
         InProperties(cases, Sub(p)
@@ -489,6 +496,20 @@ Public Class CasesTests
         Assert.Equal("1002", shownCase)
         Assert.True(all.IndexOf("Case 1001 - Rang Jane") < all.IndexOf("Task - Toner ordered"))
         Assert.Equal("1002", modMain.glbCopiedCase)
+    End Sub
+
+    <Fact>
+    Public Sub Copy_case_number_of_a_task_note_whose_task_is_gone_copies_nothing()
+        TestDb.Fresh()
+        Seed()
+        TestDb.Exec("INSERT INTO TaskNotes (tasknotesTaskID, tasknotesDateTime, tasknotesDescription) VALUES (9, @p0, 'orphan')", Today)
+        Dim cases As ucCases = OpenCases()
+        modMain.glbCopiedCase = "1001"
+        OnShown(Of frmNotesActivity)(Sub(a) a.butCopyCaseNumber.PerformClick())
+
+        cases.butActivity.PerformClick()
+
+        Assert.Equal("", modMain.glbCopiedCase)
     End Sub
 
     <Theory>

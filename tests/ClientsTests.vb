@@ -128,6 +128,23 @@ Public Class ClientsTests
         Assert.Equal("Manage Me - Clients - Delta Group", Title())
     End Sub
 
+    <Fact>
+    Public Sub Client_moved_to_Australia_without_a_state_saves_and_the_refocus_ends_when_a_column_filter_hides_it()
+        TestDb.Fresh()
+        AddClient("Acme")
+        Dim clients As ucCLients = OpenClients()
+        clients.gvClients.ActiveFilterString = "[Location] = 'New Zealand'" ' the user's filter on the Location column
+        OnShown(Of frmClientProperties)(Sub(f)
+                                            f.cbeLocation.SelectedItem = "Australia"
+                                            f.butSave.PerformClick()
+                                        End Sub)
+
+        clients.butProperties.PerformClick()
+
+        Assert.Equal("Australia|", TestDb.Scalar("SELECT clientLocation1 || '|' || clientLocation2 FROM Clients"))
+        Assert.Equal(0, clients.gvClients.RowCount)
+    End Sub
+
     <Theory>
     <InlineData(" ", "A client name is required.")>
     <InlineData("BETA", "BETA already exists.")>
@@ -352,6 +369,21 @@ Public Class ClientsTests
 
         Assert.Equal("Gamma", Focused(clients.gvClients, "clientName"))
         Assert.Equal("Manage Me - Clients - Gamma", Title())
+    End Sub
+
+    <Fact>
+    Public Sub Picking_a_contact_whose_client_a_column_filter_hides_leaves_the_focus_as_it_is()
+        TestDb.Fresh()
+        AddClient("Acme")
+        AddClient("Beta", "Australia", "Victoria")
+        AddContact(2, "Kim Lee")
+        Dim clients As ucCLients = OpenClients()
+        clients.gvClients.ActiveFilterString = "[Location] = 'New Zealand'"
+        OnShown(Of frmContactsAll)(Sub(f) f.gvContacts.PerformDoubleClick())
+
+        clients.butContactList.PerformClick()
+
+        Assert.Equal("Acme", Focused(clients.gvClients, "clientName"))
     End Sub
 
     <Theory>

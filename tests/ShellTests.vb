@@ -29,9 +29,10 @@ Public Class ShellTests
     Public Sub J2_Start_without_a_database_says_so_and_stops()
         TestDb.Fresh()
         modMain.connectionString = "Data Source=" & IO.Path.Combine(IO.Path.GetTempPath(), "missing-" & Guid.NewGuid().ToString("N") & ".db") & ";Version=3;FailIfMissing=True"
-        Dim shown As String = Nothing
+        Dim shown As String = Nothing, waitUp As Boolean = True
         XtraMessageBox.AutoAnswer = Function(text)
                                         shown = text
+                                        waitUp = DevExpress.XtraSplashScreen.SplashScreenManager.WaitForm IsNot Nothing
                                         Return DialogResult.OK
                                     End Function
 
@@ -40,6 +41,7 @@ Public Class ShellTests
         ' Mono fails to show the form that closed itself in Load; the start catches exactly this.
         Assert.Throws(Of ObjectDisposedException)(Sub() main.Show())
         Assert.StartsWith("Unable to connect to database", shown)
+        Assert.False(waitUp)
         Assert.True(modMain.dbNotFound)
         Assert.True(main.IsDisposed)
         Assert.NotEqual("Manage Me - Dashboard", main.Text)

@@ -124,6 +124,24 @@ Public Class TasksTests
     End Sub
 
     <Fact>
+    Public Sub Task_properties_refuse_to_save_without_a_due_date()
+        TestDb.Fresh()
+        AddTask("call", "Open", Today)
+        Dim todo As ucToDo = OpenTasks()
+        XtraMessageBox.LastText = Nothing
+        XtraMessageBox.AutoAnswer = Function(text) DialogResult.OK
+        OnShown(Of frmTaskProperties)(Sub(f)
+                                          f.deDateDue.EditValue = Nothing
+                                          f.butSave.PerformClick()
+                                      End Sub)
+
+        todo.butEdit.PerformClick()
+
+        Assert.Equal("A due date is required.", XtraMessageBox.LastText)
+        Assert.Equal(Today, CDate(TestDb.Scalar("SELECT taskDateDue FROM Tasks")))
+    End Sub
+
+    <Fact>
     Public Sub J35_Task_notes_add_then_view_then_Edit_and_Save()
         TestDb.Fresh()
         AddTask("call", "Open", Today)

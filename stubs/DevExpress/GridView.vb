@@ -132,7 +132,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CustomUnboundColumnData As EventHandler(Of CustomColumnDataEventArgs)
         Public Event RowStyle As EventHandler(Of RowStyleEventArgs)
         Public Event RowCellStyle As EventHandler(Of RowCellStyleEventArgs)
-        Public Event CellValueChanging As EventHandler(Of CellValueChangedEventArgs)
+        Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
         Public Event FocusedRowChanged As EventHandler(Of FocusedRowChangedEventArgs)
         Public Event DoubleClick As EventHandler
 
@@ -221,6 +221,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             Return column.DisplayFormat.GetDisplayText(GetRowCellValue(rowHandle, column))
+        End Function
+
+        Public Function GetDataRow(rowHandle As Integer) As DataRow
+            Dim r = Shown()
+            If rowHandle < 0 OrElse rowHandle >= r.Count Then Return Nothing
+            Return src(r(rowHandle)).Row
         End Function
 
         Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, fieldName As String) As Object
