@@ -9,7 +9,7 @@ Public Class frmClientCases
     ''' </summary>
     Public casesDataAdapter As New SqlClient.SqlDataAdapter
 
-    Private Sub butCancel_Click(sender As Object, e As EventArgs) Handles butClose.Click
+    Private Sub butClose_Click(sender As Object, e As EventArgs) Handles butClose.Click
 
         Me.Close()
 

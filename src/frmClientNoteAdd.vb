@@ -33,7 +33,7 @@ Public Class frmClientNoteAdd
         Me.Close()
     End Sub
 
-    Private Sub frmNoteAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmClientNoteAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim usingClientName As String
 
         txtDateTime.Text = ""

@@ -3,11 +3,11 @@ Imports System.Data.SqlClient
 Public Class frmClientTasks
     Public taskDataAdapter As New SqlDataAdapter
 
-    Private Sub butCancel_Click(sender As Object, e As EventArgs) Handles butClose.Click
+    Private Sub butClose_Click(sender As Object, e As EventArgs) Handles butClose.Click
         Me.Close()
     End Sub
 
-    Private Sub frmClientCases_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmClientTasks_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         txtClient.Text = glbSelectedClient
         Dim connection As New SqlConnection(connectionString)

@@ -31,12 +31,12 @@ Public Class frmScheduleSearchLookup
 
     Private Sub butCaseLookup_Click(sender As Object, e As EventArgs) Handles butCaseLookup.Click
         Dim fSearchCase As New frmCaseSearch
-        AddHandler fSearchCase.CustDataEvent, AddressOf evtFromFrmCaseAdd
+        AddHandler fSearchCase.CustDataEvent, AddressOf evtFromFrmCaseSearch
         fSearchCase.ShowDialog()
         fSearchCase.Dispose()
     End Sub
 
-    Private Sub evtFromFrmCaseAdd(sender As Object, e As frmCaseSearch.CustDataEventArgs)
+    Private Sub evtFromFrmCaseSearch(sender As Object, e As frmCaseSearch.CustDataEventArgs)
         ' Setting the case number first fires EditValueChanged, which reloads the appointment grid
         ' for this case.
         txtCaseNumber.Text = e.MyValue
