@@ -398,7 +398,7 @@ Public Class frmCaseProperties
     ''' </summary>
     Private Sub gvNotes_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvNotes.CustomUnboundColumnData
         If e.Column.FieldName = "Docs" AndAlso e.IsGetData Then
-            e.Value = getTotalValue(e.ListSourceRowIndex)
+            e.Value = noteHasDocs(e.ListSourceRowIndex)
         End If
     End Sub
 
@@ -406,7 +406,7 @@ Public Class frmCaseProperties
     ''' Returns True when at least one CaseDocuments row points at the note. Example: note 42 with
     ''' two documents gives a count of 2, so True. Every document is scanned for each row.
     ''' </summary>
-    Private Function getTotalValue(ByVal listSourceRowIndex As Integer) As Boolean
+    Private Function noteHasDocs(ByVal listSourceRowIndex As Integer) As Boolean
         Dim lCount As Integer = 0
         Dim lNoteID As Integer = CType(gvNotes.GetListSourceRowCellValue(listSourceRowIndex, "notesID"), Integer)
         For Each drDocs As DataRow In dsDocs.Tables(0).Rows
@@ -457,9 +457,9 @@ Public Class frmCaseProperties
     End Sub
 
     Private Sub butClientDetails_Click(sender As Object, e As EventArgs) Handles butClientDetails.Click
-        Dim lFormClientAdd As New frmClientProperties
-        AddHandler lFormClientAdd.CustDataEvent, AddressOf evtFromFrmProperties
-        lFormClientAdd.ShowDialog()
+        Dim lFormClientProperties As New frmClientProperties
+        AddHandler lFormClientProperties.CustDataEvent, AddressOf evtFromFrmProperties
+        lFormClientProperties.ShowDialog()
     End Sub
 
     Private Sub evtFromFrmProperties(sender As Object, e As frmClientProperties.CustDataEventArgs)

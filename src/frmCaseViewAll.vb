@@ -48,17 +48,17 @@ Public Class frmCaseViewAll
         mmoDetails.Text = ""
         mmoNotes.Text = ""
 
-        For Each icReader As DataRow In dsNotes.Tables(0).Rows
+        For Each drNote As DataRow In dsNotes.Tables(0).Rows
 
             ' Every note is fetched and filtered here; IDs match only after trimming both sides as
             ' strings.
-            If icReader("notesCaseID").ToString.Trim = glbSelectedCase.Trim Then
+            If drNote("notesCaseID").ToString.Trim = glbSelectedCase.Trim Then
                 ' CDate parses with the current culture, while the header always prints as
                 ' dd/MM/yyyy HH:mm.
-                mmoNotes.Text = mmoNotes.Text & "======== " & Format(CDate(icReader("notesDateTime").ToString), "dd/MM/yyyy HH:mm") & " ====================" & vbNewLine
-                mmoNotes.Text = mmoNotes.Text & icReader("notesDescription").ToString & vbNewLine
+                mmoNotes.Text = mmoNotes.Text & "======== " & Format(CDate(drNote("notesDateTime").ToString), "dd/MM/yyyy HH:mm") & " ====================" & vbNewLine
+                mmoNotes.Text = mmoNotes.Text & drNote("notesDescription").ToString & vbNewLine
                 mmoNotes.Text = mmoNotes.Text & "--------------------------------------------------------------------------------------" & vbNewLine
-                mmoNotes.Text = mmoNotes.Text & icReader("notesDetails").ToString & vbNewLine & vbNewLine
+                mmoNotes.Text = mmoNotes.Text & drNote("notesDetails").ToString & vbNewLine & vbNewLine
             End If
         Next
 

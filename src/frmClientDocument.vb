@@ -47,9 +47,9 @@ Partial Public Class frmClientDocument
             lDocType = "Existing"
             ' If more than one row matches the note, each row overwrites the editor and only the
             ' last row's text is shown.
-            For Each contractRow As DataRow In dsClientDocs.Tables(0).Rows
-                recClientDocument.RtfText = contractRow("clientDocDocument").ToString
-            Next contractRow
+            For Each documentRow As DataRow In dsClientDocs.Tables(0).Rows
+                recClientDocument.RtfText = documentRow("clientDocDocument").ToString
+            Next documentRow
         End If
 
         'set formstart cursor curser
@@ -107,9 +107,9 @@ Partial Public Class frmClientDocument
         Else
             ' Every loaded row gets the current text, so all rows for the note end up with the
             ' same document.
-            For Each contractRow As DataRow In dsClientDocs.Tables(0).Rows
-                contractRow("clientDocDocument") = recClientDocument.RtfText
-            Next contractRow
+            For Each documentRow As DataRow In dsClientDocs.Tables(0).Rows
+                documentRow("clientDocDocument") = recClientDocument.RtfText
+            Next documentRow
         End If
 
         'creates commands to insert and update

@@ -267,10 +267,10 @@ Public Class frmClientProperties
         End If
 
         If Not e.IsGetData Then Return
-        e.Value = getTotalValue(e.ListSourceRowIndex)
+        e.Value = noteHasDocs(e.ListSourceRowIndex)
     End Sub
 
-    Private Function getTotalValue(ByVal listSourceRowIndex As Integer) As Boolean
+    Private Function noteHasDocs(ByVal listSourceRowIndex As Integer) As Boolean
 
         Dim hasDocs As Boolean = False
         Dim clientNoteID As Integer = CInt(gvNotes.GetListSourceRowCellValue(listSourceRowIndex, "clientNotesID"))

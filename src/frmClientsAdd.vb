@@ -55,9 +55,9 @@ Public Class frmClientsAdd
         ' that list cannot be typed into.
         cbeState.SelectedItem = "Queensland"
 
-        Dim connectionCheckerString As New SqlClient.SqlConnection(connectionString)
+        Dim clientsConnection As New SqlClient.SqlConnection(connectionString)
 
-        clientsDataAdapter.SelectCommand = New SqlCommand("SELECT * FROM Clients", connectionCheckerString)
+        clientsDataAdapter.SelectCommand = New SqlCommand("SELECT * FROM Clients", clientsConnection)
 
     End Sub
 

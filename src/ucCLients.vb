@@ -72,7 +72,7 @@ Public Class ucCLients
     Private Sub gvClients_CustomUnboundColumnData(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles gvClients.CustomUnboundColumnData
         If (e.Column.FieldName = "Location" And e.IsGetData = True) Then
             e.Column.OptionsColumn.AllowEdit = False
-            e.Value = getClientFromIndex(CType(sender, DevExpress.XtraGrid.Views.Base.ColumnView), e.ListSourceRowIndex)
+            e.Value = getLocationFromIndex(CType(sender, DevExpress.XtraGrid.Views.Base.ColumnView), e.ListSourceRowIndex)
         End If
     End Sub
 
@@ -80,7 +80,7 @@ Public Class ucCLients
     ''' Builds the Location text. For example, "Australia" with "Sydney" gives "Sydney, Australia",
     ''' "Other" with "Fiji" gives "Fiji", and any other clientLocation1 is shown on its own.
     ''' </summary>
-    Private Function getClientFromIndex(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ByVal listSourceRowIndex As Integer) As String
+    Private Function getLocationFromIndex(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ByVal listSourceRowIndex As Integer) As String
         Dim row As DataRow = dsClients.Tables(0).Rows(listSourceRowIndex)
         Dim loc As String
 

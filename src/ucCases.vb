@@ -174,11 +174,11 @@ Public Class ucCases
     Private Function getTotalValue(ByVal listSourceRowIndex As Integer) As Integer
         Dim numberNotes As Integer = 0
         Dim row As DataRow
-        Dim strWork As String = gvCases.GetListSourceRowCellValue(listSourceRowIndex, "caseNumber")
+        Dim strCaseNumber As String = gvCases.GetListSourceRowCellValue(listSourceRowIndex, "caseNumber")
         For Each row In dsNotes.Tables(0).Rows
             ' Both sides are trimmed, so padding on notesCaseID or the case number does not stop a
             ' match.
-            If row.Item("notesCaseID").ToString().Trim = strWork.Trim Then
+            If row.Item("notesCaseID").ToString().Trim = strCaseNumber.Trim Then
                 numberNotes = numberNotes + 1
             End If
         Next
@@ -192,9 +192,9 @@ Public Class ucCases
         Dim numberDocs As Integer = 0
         Dim rowNote As DataRow
         Dim rowDoc As DataRow
-        Dim strWork As String = gvCases.GetListSourceRowCellValue(listSourceRowIndex, "caseNumber")
+        Dim strCaseNumber As String = gvCases.GetListSourceRowCellValue(listSourceRowIndex, "caseNumber")
         For Each rowNote In dsNotes.Tables(0).Rows
-            If rowNote.Item("notesCaseID").ToString().Trim = strWork.Trim Then
+            If rowNote.Item("notesCaseID").ToString().Trim = strCaseNumber.Trim Then
                 ' Hurrah - a note that matches a case! (Note case ID is the case Number).
                 ' Now search the document list for a doc that has the right note ID
                 For Each rowDoc In dsDocs.Tables(0).Rows
@@ -211,7 +211,7 @@ Public Class ucCases
         subBuildFilter()
     End Sub
 
-    Private Sub beiCompletedTransferred_EditValueChanged(sender As Object, e As EventArgs) Handles beiTransferred.EditValueChanged
+    Private Sub beiTransferred_EditValueChanged(sender As Object, e As EventArgs) Handles beiTransferred.EditValueChanged
         subBuildFilter()
 
     End Sub
@@ -221,7 +221,7 @@ Public Class ucCases
 
     End Sub
 
-    Private Sub beiOpen_EditValueChanged(sender As Object, e As EventArgs) Handles beiScheduled.EditValueChanged
+    Private Sub beiScheduled_EditValueChanged(sender As Object, e As EventArgs) Handles beiScheduled.EditValueChanged
         subBuildFilter()
     End Sub
 

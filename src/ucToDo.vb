@@ -45,12 +45,12 @@ Public Class ucToDo
 
         lOverdue = 0
 
-        Dim cnStudy As New SqlClient.SqlConnection(connectionString)
+        Dim cnTasks As New SqlClient.SqlConnection(connectionString)
 
         ' Clear before Fill so a reload does not append a second copy of every row.
         dsToDo.Clear()
 
-        taskDataAdapter.SelectCommand = New SqlClient.SqlCommand("SELECT * FROM Tasks", cnStudy)
+        taskDataAdapter.SelectCommand = New SqlClient.SqlCommand("SELECT * FROM Tasks", cnTasks)
         taskDataAdapter.Fill(dsToDo, "Tasks")
 
         'COUNT NUMBER OF OVERDUE TASKS
@@ -181,24 +181,24 @@ Public Class ucToDo
             ' one of them must have run first.
             Call taskDataAdapter.Fill(dsToDoFull, "TasksFull")
 
-            Dim bFourFound As Boolean = False
+            Dim bTaskFound As Boolean = False
 
             ' Walks down from the first row to put focus back on the edited task. The first row is
             ' checked here because the loop moves before it compares.
             gvTasks.MoveFirst()
 
             If gvTasks.GetRowCellValue(gvTasks.FocusedRowHandle, "taskID") = glbTaskID Then
-                bFourFound = True
+                bTaskFound = True
             End If
 
-            Do Until bFourFound = True Or gvTasks.RowCount = 0
+            Do Until bTaskFound = True Or gvTasks.RowCount = 0
                 gvTasks.MoveNext()
                 If gvTasks.GetRowCellValue(gvTasks.FocusedRowHandle, "taskID") = glbTaskID Then
-                    bFourFound = True
+                    bTaskFound = True
                 End If
                 ' If the last row is reached without a match, focus goes back to the first row; with
                 ' no rows shown (the saved task filtered out) the loop does not start.
-                If bFourFound = False And gvTasks.IsLastRow = True Then
+                If bTaskFound = False And gvTasks.IsLastRow = True Then
                     gvTasks.MoveFirst()
                     Exit Do
                 End If
@@ -278,15 +278,15 @@ Public Class ucToDo
 
             ' The display text holds only the date, so a task due at 14:30 today compares equal to
             ' Today and is coloured green, not red.
-            Dim category As Date = View.GetRowCellDisplayText(e.RowHandle, View.Columns("taskDateDue"))
+            Dim dueDate As Date = View.GetRowCellDisplayText(e.RowHandle, View.Columns("taskDateDue"))
 
-            If category < Today Then
+            If dueDate < Today Then
 
                 e.Appearance.BackColor = Color.OrangeRed
                 ' HighPriority makes this colour win over the grid's other row appearances.
                 e.HighPriority = True
 
-            ElseIf category = Today Then
+            ElseIf dueDate = Today Then
 
                 e.Appearance.BackColor = Color.SpringGreen
                 e.HighPriority = True
@@ -306,11 +306,11 @@ Public Class ucToDo
 
             lOverdue = 0
 
-            Dim cnStudy As New SqlClient.SqlConnection(connectionString)
+            Dim cnTasks As New SqlClient.SqlConnection(connectionString)
 
             dsToDo.Clear()
 
-            taskDataAdapter.SelectCommand = New SqlClient.SqlCommand("SELECT * FROM Tasks", cnStudy)
+            taskDataAdapter.SelectCommand = New SqlClient.SqlCommand("SELECT * FROM Tasks", cnTasks)
             taskDataAdapter.Fill(dsToDo, "Tasks")
 
             'COUNT NUMBER OF OVERDUE TASKS
