@@ -25,11 +25,10 @@ Public Class frmNotesActivity
 
         Dim conn As New SqlConnection(connectionString)
         Dim dr As DataRow
-        Dim drCases As DataRow
+        Dim drCaseNote As DataRow
         Dim drTaskNote As DataRow
         Dim drTask As DataRow
-        ' This local hides the outer glbDateTime, which butViewAll_Click sets.
-        Dim glbDateTime As DateTime
+        Dim noteDateTime As DateTime
 
         ' Clear first so that reopening the form does not add the fetched rows again.
         dsNotes.Clear()
@@ -51,24 +50,24 @@ Public Class frmNotesActivity
 
         dsAllNotes.Clear()
 
-        For Each drCases In dsNotes.Tables(0).Rows
+        For Each drCaseNote In dsNotes.Tables(0).Rows
             dr = dsAllNotes.Tables(0).NewRow
-            glbDateTime = drCases("notesDateTime").ToString
-            dr("NoteID") = CInt(drCases("notesID").ToString)
-            dr("NoteDate") = FormatDateTime(glbDateTime, DateFormat.ShortDate)
-            dr("NoteDateTime") = drCases("notesDateTime").ToString
-            dr("NoteCaseNumber") = drCases("notesCaseID").ToString
+            noteDateTime = drCaseNote("notesDateTime").ToString
+            dr("NoteID") = CInt(drCaseNote("notesID").ToString)
+            dr("NoteDate") = FormatDateTime(noteDateTime, DateFormat.ShortDate)
+            dr("NoteDateTime") = drCaseNote("notesDateTime").ToString
+            dr("NoteCaseNumber") = drCaseNote("notesCaseID").ToString
             dr("NoteType") = "Case"
-            dr("NoteDescription") = drCases("notesDescription").ToString
-            dr("NoteDetail") = drCases("notesDetails").ToString
+            dr("NoteDescription") = drCaseNote("notesDescription").ToString
+            dr("NoteDetail") = drCaseNote("notesDetails").ToString
             dsAllNotes.Tables(0).Rows.Add(dr)
         Next
 
         For Each drTaskNote In dsTaskNotes.Tables(0).Rows
             dr = dsAllNotes.Tables(0).NewRow
-            glbDateTime = drTaskNote("tasknotesDateTime").ToString
+            noteDateTime = drTaskNote("tasknotesDateTime").ToString
             dr("NoteID") = CInt(drTaskNote("tasknotesID").ToString)
-            dr("NoteDate") = FormatDateTime(glbDateTime, DateFormat.ShortDate)
+            dr("NoteDate") = FormatDateTime(noteDateTime, DateFormat.ShortDate)
             dr("NoteDateTime") = drTaskNote("tasknotesDateTime").ToString
             ' Scans every task for each task note. If several match, the last one wins. If none
             ' match, NoteCaseNumber stays unset.
@@ -109,7 +108,7 @@ Public Class frmNotesActivity
 
         ' NoteDate holds short-date text from FormatDateTime, so this compares text: both sides
         ' must use the same current-culture short-date format or no rows will match.
-        gvAllNotes.ActiveFilterCriteria = CriteriaOperator.Parse("[NoteDate] = ?", currentDate.ToShortDateString.ToString)
+        gvAllNotes.ActiveFilterCriteria = CriteriaOperator.Parse("[NoteDate] = ?", currentDate.ToShortDateString)
 
         If gvAllNotes.RowCount > 0 Then
             butView.Visible = True

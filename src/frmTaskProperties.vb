@@ -109,29 +109,21 @@ Public Class frmTaskProperties
 
         'Set the subject of the scheduled task
 
-        Dim strTempDescription As String
-        Dim strTempCaseNumber As String
-        Dim strTempClient As String
-
-        strTempDescription = txtDescription.Text
-        strTempCaseNumber = txtCaseNumber.Text
-        strTempClient = txtClient.Text
-
         ' A case number of only spaces is stored as empty. The client check uses length only, so
         ' spaces are kept.
-        If strTempCaseNumber.Trim <> "" Then
-            glbCaseNumber = strTempCaseNumber
+        If txtCaseNumber.Text.Trim <> "" Then
+            glbCaseNumber = txtCaseNumber.Text
         Else
             glbCaseNumber = ""
         End If
 
-        If strTempClient.Length > 0 Then
-            glbClientFromTask = strTempClient
+        If txtClient.Text.Length > 0 Then
+            glbClientFromTask = txtClient.Text
         Else
             glbClientFromTask = ""
         End If
 
-        glbCaseText = strTempDescription
+        glbCaseText = txtDescription.Text
         glbAppointmentFromTask = True
         ucScheduler.Instance.SchedulerControl1.CreateAppointment(False, False)
 

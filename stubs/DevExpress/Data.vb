@@ -93,7 +93,7 @@ Namespace DevExpress.Data.Filtering
         Friend Function Fit(getField As Func(Of String, Object)) As Boolean
             field = getField
             pos = 0
-            Return CBool(OrExpr())
+            Return OrExpr()
         End Function
 
         Private Function Peek() As String
