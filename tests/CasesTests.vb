@@ -51,7 +51,7 @@ Public Class CasesTests
     End Function
 
     <Fact>
-    Public Sub J19_Case_list_newest_first_with_notes_count_row_count_and_title()
+    Public Sub Case_list_newest_first_with_notes_count_row_count_and_title()
         TestDb.Fresh()
         Seed()
         TestDb.Exec("INSERT INTO Cases VALUES ('1003', 2, 3, 'Backup failed', '', '', 2, 3)")
@@ -111,7 +111,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J20_Add_case_with_a_new_client_and_contact_made_on_the_spot_and_the_next_starts_blank()
+    Public Sub Add_case_with_a_new_client_and_contact_made_on_the_spot_and_the_next_starts_blank()
         TestDb.Fresh()
         Seed()
         Dim cases As ucCases = OpenCases()
@@ -212,7 +212,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J21_Properties_save_contact_priority_status_and_email_subject_and_refocus_the_case()
+    Public Sub Properties_save_contact_priority_status_and_email_subject_and_refocus_the_case()
         TestDb.Fresh()
         Seed()
         TestDb.Exec("INSERT INTO Cases VALUES ('1003', 2, 3, 'Backup failed', '', '', 2, 3)")
@@ -248,7 +248,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J22_Add_a_note_from_the_ribbon_then_view_edit_and_save_it_from_properties()
+    Public Sub Add_a_note_from_the_ribbon_then_view_edit_and_save_it_from_properties()
         TestDb.Fresh()
         Seed()
         Dim cases As ucCases = OpenCases("1001")
@@ -284,7 +284,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J23_Note_document_is_saved_once_reported_as_Save_and_shown_in_the_Docs_column()
+    Public Sub Note_document_is_saved_once_reported_as_Save_and_shown_in_the_Docs_column()
         TestDb.Fresh()
         Seed()
         AddNote("1001", "older", Now.AddHours(-2))
@@ -314,7 +314,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J24_View_all_lists_every_note_of_the_case_newest_first()
+    Public Sub View_all_lists_every_note_of_the_case_newest_first()
         TestDb.Fresh()
         Seed()
         AddNote("1001", "first call", Now.AddHours(-2))
@@ -333,7 +333,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J25_Contact_edited_from_properties_then_the_case_still_saves()
+    Public Sub Contact_edited_from_properties_then_the_case_still_saves()
         TestDb.Fresh()
         Seed()
         Dim cases As ucCases = OpenCases("1001")
@@ -356,7 +356,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J25_Client_details_and_a_new_contact_from_properties()
+    Public Sub Client_details_and_a_new_contact_from_properties()
         TestDb.Fresh()
         Seed()
         Dim cases As ucCases = OpenCases("1001")
@@ -380,7 +380,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J26_Email_without_Outlook_running_says_so()
+    Public Sub Email_without_Outlook_running_says_so()
         TestDb.Fresh()
         Seed()
         AddNote("1001", "n", Now)
@@ -397,7 +397,7 @@ Public Class CasesTests
     <Theory>
     <InlineData("Jane", "jane@acme.example")>
     <InlineData("Bob", "bob@acme.example")>
-    Public Sub J26_Email_with_Outlook_running_drafts_to_the_chosen_contact(contact As String, address As String)
+    Public Sub Email_with_Outlook_running_drafts_to_the_chosen_contact(contact As String, address As String)
         TestDb.Fresh()
         Seed()
         AddNote("1001", "n", Now)
@@ -420,7 +420,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J27_Timesheet_line_names_the_case_client_and_newest_note()
+    Public Sub Timesheet_line_names_the_case_client_and_newest_note()
         TestDb.Fresh()
         Seed()
         AddNote("1001", "Rang Jane", Now.AddHours(-1))
@@ -433,7 +433,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J28_Copy_number_client_and_description_from_the_list_menu_disabled_when_empty()
+    Public Sub Copy_number_client_and_description_from_the_list_menu_disabled_when_empty()
         TestDb.Fresh()
         Seed()
         TestDb.Exec("UPDATE Settings SET settingValueString = 'true' WHERE settingName = 'showClosedCases'")
@@ -452,7 +452,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J29_Schedule_search_lists_the_cases_appointments_newest_first()
+    Public Sub Schedule_search_lists_the_cases_appointments_newest_first()
         TestDb.Fresh()
         Seed()
         TestDb.Exec("INSERT INTO Appointments (Type, StartDate, EndDate, Subject, Description, ResourceID, CustomField1) VALUES (0, @p0, @p0, 'Visit', 'first', 1, '1001'), (0, @p1, @p1, 'Revisit', 'second', 1, '1001'), (0, @p1, @p1, 'Other', '', 1, '1002')", Today.AddDays(1), Today.AddDays(3))
@@ -466,7 +466,7 @@ Public Class CasesTests
     End Sub
 
     <Fact>
-    Public Sub J30_Notes_activity_of_today_opens_a_note_shows_its_case_and_views_all()
+    Public Sub Notes_activity_of_today_opens_a_note_shows_its_case_and_views_all()
         TestDb.Fresh()
         Seed()
         AddNote("1001", "Rang Jane", Today.AddHours(9))

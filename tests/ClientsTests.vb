@@ -34,7 +34,7 @@ Public Class ClientsTests
     End Function
 
     <Fact>
-    Public Sub J10_Client_list_is_sorted_by_name_with_row_count_and_title()
+    Public Sub Client_list_is_sorted_by_name_with_row_count_and_title()
         TestDb.Fresh()
         AddClient("Zulu Ltd")
         AddClient("Acme")
@@ -61,7 +61,7 @@ Public Class ClientsTests
     <Theory>
     <InlineData("Australia", "Tasmainia", True, False)>
     <InlineData("Other", "Tonga", False, True)>
-    Public Sub J11_Add_client_shows_states_or_other_list_saves_and_focuses_the_new_client_the_find_text_hid(location As String, where As String, states As Boolean, others As Boolean)
+    Public Sub Add_client_shows_states_or_other_list_saves_and_focuses_the_new_client_the_find_text_hid(location As String, where As String, states As Boolean, others As Boolean)
         TestDb.Fresh()
         AddClient("Acme")
         AddClient("Zulu")
@@ -107,7 +107,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J12_Client_properties_by_double_click_saves_and_refocuses_the_client_the_find_text_hid()
+    Public Sub Client_properties_by_double_click_saves_and_refocuses_the_client_the_find_text_hid()
         TestDb.Fresh()
         AddClient("Acme", "Australia", "Victoria")
         AddClient("Beta")
@@ -188,7 +188,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J13_Client_note_is_added_then_viewed_read_only_and_its_details_edited()
+    Public Sub Client_note_is_added_then_viewed_read_only_and_its_details_edited()
         TestDb.Fresh()
         AddClient("Acme")
         Dim clients As ucCLients = OpenClients()
@@ -217,7 +217,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J14_Note_document_is_saved_once_per_note_and_the_note_hears_of_it()
+    Public Sub Note_document_is_saved_once_per_note_and_the_note_hears_of_it()
         TestDb.Fresh()
         AddClient("Acme")
         TestDb.Exec("INSERT INTO ClientNotes (clientID, clientDateTime, clientNoteDescription, clientDocDetails) VALUES (1, @p0, 'Site visit', '')", Today)
@@ -253,7 +253,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J15_Contacts_lists_the_clients_contacts_adds_one_and_edits_it()
+    Public Sub Contacts_lists_the_clients_contacts_adds_one_and_edits_it()
         TestDb.Fresh()
         AddClient("Acme")
         AddClient("Beta")
@@ -313,7 +313,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J16_Client_cases_lists_the_clients_cases_newest_first_opens_one_and_copies_its_number()
+    Public Sub Client_cases_lists_the_clients_cases_newest_first_opens_one_and_copies_its_number()
         TestDb.Fresh()
         AddClient("O'Neil & Co")
         AddClient("Zulu")
@@ -338,7 +338,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J17_Client_tasks_lists_only_the_clients_tasks_newest_first()
+    Public Sub Client_tasks_lists_only_the_clients_tasks_newest_first()
         TestDb.Fresh()
         AddClient("O'Neil & Co")
         TestDb.Exec("INSERT INTO Tasks (taskClient, taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES (@p0, 'first', 'Open', @p1, @p1), ('Zulu', 'other', 'Open', @p1, @p1), (@p0, 'second', 'Closed', @p1, @p1)", "O'Neil & Co", Today.AddDays(5))
@@ -352,7 +352,7 @@ Public Class ClientsTests
     End Sub
 
     <Fact>
-    Public Sub J18_All_contacts_picks_a_contact_and_its_client_is_focused()
+    Public Sub All_contacts_picks_a_contact_and_its_client_is_focused()
         TestDb.Fresh()
         AddClient("Acme")
         AddClient("Beta")
@@ -393,7 +393,7 @@ Public Class ClientsTests
     <InlineData("+south fiji", "South Seas Trading")>
     <InlineData("-samoa", "Acme Holdings,South Seas Trading")>
     <InlineData("Client:south", "South Seas Trading")>
-    Public Sub J9_Find_panel_in_the_client_list_takes_keywords_phrases_plus_minus_and_columns(find As String, names As String)
+    Public Sub Find_panel_in_the_client_list_takes_keywords_phrases_plus_minus_and_columns(find As String, names As String)
         TestDb.Fresh()
         AddClient("Acme Holdings", "Australia", "New South Wales")
         AddClient("Beta Traders", "Other", "Samoa")

@@ -48,7 +48,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J38_Scheduler_shows_this_weeks_appointments_by_resource_with_labels_and_statuses_from_the_database()
+    Public Sub Scheduler_shows_this_weeks_appointments_by_resource_with_labels_and_statuses_from_the_database()
         TestDb.Fresh()
         AddAppointment(1, "Site visit", Today.AddHours(10), 1, 2)
         AddAppointment(2, "Next month", Today.AddDays(30), 0, 0)
@@ -87,7 +87,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J39_New_changed_and_deleted_appointments_are_written_and_the_new_row_gets_its_UniqueID()
+    Public Sub New_changed_and_deleted_appointments_are_written_and_the_new_row_gets_its_UniqueID()
         TestDb.Fresh()
         AddAppointment(41, "Older", Today.AddDays(-60), 0, 0)
         Start(Function(m) m.aceScheduler)
@@ -119,7 +119,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J40_Calendar_button_hides_and_shows_the_calendar_whose_picked_day_moves_the_scheduler()
+    Public Sub Calendar_button_hides_and_shows_the_calendar_whose_picked_day_moves_the_scheduler()
         TestDb.Fresh()
         AddAppointment(1, "Next month", Today.AddDays(30).AddHours(9), 0, 0)
         Start(Function(m) m.aceScheduler)
@@ -135,7 +135,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J41_Search_by_case_lists_its_appointments_newest_first_and_goes_to_the_chosen_date()
+    Public Sub Search_by_case_lists_its_appointments_newest_first_and_goes_to_the_chosen_date()
         TestDb.Fresh()
         AddCaseAndTask()
         AddAppointment(1, "First visit", Today.AddDays(-40).AddHours(9), 0, 0, "C100")
@@ -173,7 +173,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J31_Scheduling_a_case_from_the_list_fills_the_appointment_and_the_next_one_starts_blank()
+    Public Sub Scheduling_a_case_from_the_list_fills_the_appointment_and_the_next_one_starts_blank()
         TestDb.Fresh()
         AddCaseAndTask()
         Start(Function(m) m.aceCases)
@@ -189,7 +189,7 @@ Public Class SchedulerTests
     End Sub
 
     <Fact>
-    Public Sub J36_Scheduling_a_task_after_a_case_fills_the_appointment_from_the_task_with_a_new_appointments_label()
+    Public Sub Scheduling_a_task_after_a_case_fills_the_appointment_from_the_task_with_a_new_appointments_label()
         TestDb.Fresh()
         AddCaseAndTask()
         Dim main As frmMain = Start(Function(m) m.aceCases)

@@ -11,7 +11,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J1_Start_loads_schedule_and_tasks_and_opens_the_dashboard()
+    Public Sub Start_loads_schedule_and_tasks_and_opens_the_dashboard()
         TestDb.Fresh()
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('Ring back', 'Open', @p0, @p0)", Today.AddDays(3))
         Dim waits As Integer = DevExpress.XtraSplashScreen.SplashScreenManager.ShownCount
@@ -26,7 +26,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J2_Start_without_a_database_says_so_and_stops()
+    Public Sub Start_without_a_database_says_so_and_stops()
         TestDb.Fresh()
         modMain.connectionString = "Data Source=" & IO.Path.Combine(IO.Path.GetTempPath(), "missing-" & Guid.NewGuid().ToString("N") & ".db") & ";Version=3;FailIfMissing=True"
         Dim shown As String = Nothing, waitUp As Boolean = True
@@ -49,7 +49,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J3_Each_section_is_one_shared_control_and_the_title_follows()
+    Public Sub Each_section_is_one_shared_control_and_the_title_follows()
         TestDb.Fresh()
         Dim main As frmMain = StartMain()
 
@@ -76,7 +76,7 @@ Public Class ShellTests
     <InlineData(" TRUE ", True)>
     <InlineData("false", False)>
     <InlineData("yes", False)>
-    Public Sub J4_Closing_asks_only_when_PromptOnExit_is_true_and_No_keeps_the_window(value As String, asks As Boolean)
+    Public Sub Closing_asks_only_when_PromptOnExit_is_true_and_No_keeps_the_window(value As String, asks As Boolean)
         TestDb.Fresh()
         TestDb.Exec("UPDATE Settings SET settingValueString = @p0 WHERE settingName = 'PromptOnExit'", value)
         Dim main As frmMain = StartMain()
@@ -94,12 +94,12 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J5_Overdue_alert_counts_open_tasks_past_due_at_start_and_on_each_visit_to_Tasks()
+    Public Sub Overdue_alert_counts_open_tasks_past_due_at_start_and_on_each_visit_to_Tasks()
         TestDb.Fresh()
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0), ('b', 'Open', @p0, @p0), ('c', 'On Hold', @p0, @p0), ('d', 'Closed', @p0, @p0), ('e', 'Open', @p1, @p1)", Today.AddDays(-2), Today)
         Dim before As Integer = AlertControl.ShownCount
         Dim earlierAlerts As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text = "Overdue Tasks").ToList()
-        modMain.glbShowOverdue = True ' as the dashboard sets it from showOverdueNotification (J6)
+        modMain.glbShowOverdue = True ' as the dashboard sets it from showOverdueNotification
         ucToDo.Instance.acOverdue.AutoFormDelay = 300
 
         Dim main As frmMain = StartMain()
@@ -123,7 +123,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J5_No_alert_when_showOverdueNotification_is_off()
+    Public Sub No_alert_when_showOverdueNotification_is_off()
         TestDb.Fresh()
         modMain.glbShowOverdue = False
         TestDb.Exec("INSERT INTO Tasks (taskDescription, taskStatus, taskDateDue, taskDateAdded) VALUES ('a', 'Open', @p0, @p0)", Today.AddDays(-2))
@@ -136,7 +136,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J6_Dashboard_applies_the_stored_theme_and_overdue_setting()
+    Public Sub Dashboard_applies_the_stored_theme_and_overdue_setting()
         TestDb.Fresh()
         TestDb.Exec("UPDATE Settings SET settingValueString = 'The Bezier' WHERE settingName = 'Theme'")
         TestDb.Exec("UPDATE Settings SET settingValueString = 'false' WHERE settingName = 'showOverdueNotification'")
@@ -151,7 +151,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J7_Settings_lists_themes_once_and_sorted_and_Save_writes_every_setting()
+    Public Sub Settings_lists_themes_once_and_sorted_and_Save_writes_every_setting()
         TestDb.Fresh()
         Dim main As frmMain = StartMain()
         main.aceToDo.PerformClick()
@@ -186,7 +186,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J8_About_shows_the_name_and_version()
+    Public Sub About_shows_the_name_and_version()
         TestDb.Fresh()
         Dim main As frmMain = StartMain()
         main.aceCases.PerformClick()
@@ -204,7 +204,7 @@ Public Class ShellTests
     End Sub
 
     <Fact>
-    Public Sub J9_Search_syntax_help_opens_from_the_Clients_ribbon()
+    Public Sub Search_syntax_help_opens_from_the_Clients_ribbon()
         TestDb.Fresh()
         Dim main As frmMain = StartMain()
         main.aceClients.PerformClick()

@@ -23,7 +23,7 @@ Public Class TasksTests
     <Theory>
     <InlineData("false", 2)>
     <InlineData("true", 3)>
-    Public Sub J32_Task_list_shows_newest_first_and_Closed_as_showClosedTasks_says_in_columns_that_fit(showClosed As String, shown As Integer)
+    Public Sub Task_list_shows_newest_first_and_Closed_as_showClosedTasks_says_in_columns_that_fit(showClosed As String, shown As Integer)
         TestDb.Fresh()
         TestDb.Exec("UPDATE Settings SET settingValueString = @p0 WHERE settingName = 'showClosedTasks'", showClosed)
         AddTask("first", "Open", Today.AddDays(3))
@@ -41,7 +41,7 @@ Public Class TasksTests
     End Sub
 
     <Fact>
-    Public Sub J33_Add_task_writes_the_row_and_the_list_shows_it_and_the_next_starts_without_a_due_date()
+    Public Sub Add_task_writes_the_row_and_the_list_shows_it_and_the_next_starts_without_a_due_date()
         TestDb.Fresh()
         Dim todo As ucToDo = OpenTasks()
         OnShown(Of frmTaskAdd)(Sub(f)
@@ -96,7 +96,7 @@ Public Class TasksTests
     End Sub
 
     <Fact>
-    Public Sub J34_Task_properties_save_priority_status_and_due_date_and_show_the_task_notes()
+    Public Sub Task_properties_save_priority_status_and_due_date_and_show_the_task_notes()
         TestDb.Fresh()
         AddTask("other", "Open", Today)
         AddTask("edit me", "Open", Today)
@@ -142,7 +142,7 @@ Public Class TasksTests
     End Sub
 
     <Fact>
-    Public Sub J35_Task_notes_add_then_view_then_Edit_and_Save()
+    Public Sub Task_notes_add_then_view_then_Edit_and_Save()
         TestDb.Fresh()
         AddTask("call", "Open", Today)
         Dim todo As ucToDo = OpenTasks()
@@ -173,7 +173,7 @@ Public Class TasksTests
     End Sub
 
     <Fact>
-    Public Sub J37_Copy_case_number_is_disabled_when_the_task_has_none()
+    Public Sub Copy_case_number_is_disabled_when_the_task_has_none()
         TestDb.Fresh()
         AddTask("with case", "Open", Today, "CS-77")
         AddTask("no case", "Open", Today)
