@@ -43,8 +43,7 @@ Public Class frmClientCases
     Private Sub subShowProperties()
 
         ' Callers must ensure a row exists, because this reads the focused row.
-        Dim CaseSelected = CStr(gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseNumber"))
-        glbSelectedCase = CaseSelected
+        glbSelectedCase = CStr(gvCases.GetRowCellValue(gvCases.FocusedRowHandle, "caseNumber"))
 
         Dim newPopupWindow As New frmCaseProperties()
 

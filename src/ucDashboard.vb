@@ -56,23 +56,19 @@ Public Class ucDashboard
             If foundRow("settingName").ToString = "Browser1" Then
                 ' A relative or malformed address throws here, which stops the loop and leaves any
                 ' later rows unapplied.
-                Dim Urlfield1 As New System.Uri(foundRow("settingValueString").ToString.Trim)
-                lcBrowser1.Url = Urlfield1
+                lcBrowser1.Url = New System.Uri(foundRow("settingValueString").ToString.Trim)
             End If
 
             If foundRow("settingName").ToString = "Browser2" Then
-                Dim Urlfield2 As New System.Uri(foundRow("settingValueString").ToString.Trim)
-                lcBrowser2.Url = Urlfield2
+                lcBrowser2.Url = New System.Uri(foundRow("settingValueString").ToString.Trim)
             End If
 
             If foundRow("settingName").ToString = "Browser3" Then
-                Dim Urlfield3 As New System.Uri(foundRow("settingValueString").ToString.Trim)
-                lcBrowser3.Url = Urlfield3
+                lcBrowser3.Url = New System.Uri(foundRow("settingValueString").ToString.Trim)
             End If
 
             If foundRow("settingName").ToString = "Browser4" Then
-                Dim Urlfield4 As New System.Uri(foundRow("settingValueString").ToString.Trim)
-                lcBrowser4.Url = Urlfield4
+                lcBrowser4.Url = New System.Uri(foundRow("settingValueString").ToString.Trim)
             End If
 
             If foundRow("settingName").ToString = "showOverdueNotification" Then
